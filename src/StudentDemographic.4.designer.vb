@@ -1,0 +1,67 @@
+Partial Class StudentDemographic
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TextBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents BindingNavigator1 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel3 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents DateTimePicker3 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TextBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents pgeStudentGoal As System.Windows.Forms.TabPage
+    Friend WithEvents stdGoalDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents btnAddGoal As System.Windows.Forms.Button
+    Friend WithEvents StudentGoalDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents DateTimePicker4 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TextBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents pgeStudentObjective As System.Windows.Forms.TabPage
+    Friend WithEvents pgeStudentIntervention As System.Windows.Forms.TabPage
+    Friend WithEvents DateTimePicker5 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TextBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents stdInterventionDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents btnAddIntervention As System.Windows.Forms.Button
+    Friend WithEvents DateTimePicker6 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TextBox26 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox27 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox28 As System.Windows.Forms.TextBox
+    Friend WithEvents stdObjectiveDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents btnAddObjectives As System.Windows.Forms.Button
+    Friend WithEvents TextBox31 As System.Windows.Forms.TextBox
+    Friend WithEvents lstAppendix As System.Windows.Forms.ListBox
+    Friend WithEvents pdfDocToPreview As System.Drawing.Printing.PrintDocument
+    Friend WithEvents StudentObjectiveDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents StudentInterventionDataGridView1 As System.Windows.Forms.DataGridView
+    Friend WithEvents btnGoToStudentBehaviors As System.Windows.Forms.Button
+    Friend WithEvents btnGoToStudentGoals As System.Windows.Forms.Button
+    Friend WithEvents btnGoToStudentObjectives As System.Windows.Forms.Button
+    Friend WithEvents btnGoToStudentInterventions As System.Windows.Forms.Button
+    Friend WithEvents btnGoToReports As System.Windows.Forms.Button
+    Friend WithEvents DateTimePicker7 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtRptStudentFirstName As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox29 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox30 As System.Windows.Forms.TextBox
+    Friend WithEvents CustomBehaviorTableAdapter As DEMO.BIM_DataDataSetTableAdapters.BehaviorTableAdapter
+
+End Class
