@@ -5,7 +5,6 @@ Imports System.Data.OleDb
 Partial Public Class StudentDemographic
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Custom As System.Windows.Forms.DataGridViewCheckBoxColumn
 
 
     Private Sub pgeCustomObjectives_Enter(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pgeCustomObjectives.Enter

@@ -5,7 +5,6 @@ Imports System.ComponentModel
 Partial Public Class StudentDemographic
     Inherits System.Windows.Forms.Form
     Private components As System.ComponentModel.IContainer
-    Friend WithEvents Custom As System.Windows.Forms.DataGridViewCheckBoxColumn
     Friend WithEvents btnGoToStudentBehaviorsFromGoals As System.Windows.Forms.Button
     Friend WithEvents btnGoToStudentBehaviorsFromObjectives As System.Windows.Forms.Button
     Friend WithEvents btnGoToStudents As System.Windows.Forms.Button
