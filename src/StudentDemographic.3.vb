@@ -3,7 +3,7 @@ Imports System.IO
 Partial Public Class StudentDemographic
     Inherits System.Windows.Forms.Form
 
-    Private Sub StudentDemographic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StudentDemographic_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
             ' Sets the |DataDirectory| value that connection strings resolve, so it must run
             ' before any table adapter Fill below.
@@ -236,7 +236,7 @@ Partial Public Class StudentDemographic
         End Try
     End Sub
 
-    Private Sub btnRemoveGoal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRemoveGoal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveGoal.Click
         Dim curstudent As DataRowView = Me.StudentBindingSource.Current
         Dim curbehavior As DataRowView = Me.StudentBehaviorBindingSource.Current
         Try
@@ -277,7 +277,7 @@ Partial Public Class StudentDemographic
         End Try
     End Sub
 
-    Private Sub btnRemoveIntervention_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRemoveIntervention_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveIntervention.Click
         Dim curstudent As DataRowView = Me.StudentBindingSource.Current
         Dim curbehavior As DataRowView = Me.StudentBehaviorBindingSource.Current
         Try
@@ -351,7 +351,7 @@ Partial Public Class StudentDemographic
         End Try
     End Sub
 
-    Private Sub btnRemoveObjectives_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRemoveObjectives_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveObjectives.Click
         Dim curstudent As DataRowView = Me.StudentBindingSource.Current
         Dim curbehavior As DataRowView = Me.StudentBehaviorBindingSource.Current
         Try

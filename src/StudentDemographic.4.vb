@@ -241,7 +241,7 @@ ErrHandler:
         End Try
     End Sub
 
-    Private Sub btnAddCustomBehaviorFromStudentBehavior_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddCustomBehaviorFromStudentBehavior_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddCustomBehaviorFromStudentBehavior.Click
         Try
             tabBIM.SelectedTab = pgeCustom
         Catch ex As Exception
@@ -249,7 +249,7 @@ ErrHandler:
         End Try
     End Sub
 
-    Private Sub btnAddCustomGoalFromStudentGoals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddCustomGoalFromStudentGoals_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddCustomGoalFromStudentGoals.Click
         Try
             tabBIM.SelectedTab = pgeCustom
         Catch ex As Exception
@@ -257,7 +257,7 @@ ErrHandler:
         End Try
     End Sub
 
-    Private Sub btnAddCustomObjectivesFromStudentObjectives_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddCustomObjectivesFromStudentObjectives_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddCustomObjectivesFromStudentObjectives.Click
         Try
             tabBIM.SelectedTab = pgeCustom
         Catch ex As Exception
@@ -265,7 +265,7 @@ ErrHandler:
         End Try
     End Sub
 
-    Private Sub btnAddCustomInterventionsFromStudentInterventions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAddCustomInterventionsFromStudentInterventions_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAddCustomInterventionsFromStudentInterventions.Click
         Try
             tabBIM.SelectedTab = pgeCustom
         Catch ex As Exception
@@ -273,7 +273,7 @@ ErrHandler:
         End Try
     End Sub
 
-    Private Sub StudentDemographic_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub StudentDemographic_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
             ' EndEdit commits pending control edits into the DataTable first; otherwise Update
             ' would not see them.

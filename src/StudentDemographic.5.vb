@@ -250,7 +250,8 @@ Partial Public Class StudentDemographic
 
     Private Sub ToolStripStudentSearch_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripStudentSearch.SelectedIndexChanged
         ' The combo index is used directly as the binding position, so the combo list must stay in
-        ' the same order as StudentBindingSource.
+        ' the same order as StudentBindingSource. With no name chosen (-1) the position stays.
+        If ToolStripStudentSearch.ComboBox.SelectedIndex < 0 Then Exit Sub
         StudentBindingSource.Position = ToolStripStudentSearch.ComboBox.SelectedIndex
     End Sub
 
@@ -498,7 +499,7 @@ Partial Public Class StudentDemographic
                 Me.ToolStripStudentSearch.ComboBox.ValueMember = "StudentID"
             End If
             ' The new row exists only in the dataset until a later EndEdit and Update write it.
-            Me.BindingContext(BIM_DataDataSet, "Student").AddNew()
+            Me.BindingContext(StudentBindingSource).AddNew()
             StudentFirstNameTextBox.Focus()
 
         Catch ex As Exception
@@ -534,7 +535,7 @@ Partial Public Class StudentDemographic
 
     End Sub
 
-    Private Sub StudentDemographic_Shown(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StudentDemographic_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' A new student is only added automatically when the stored position is -1.
         If currentStudentPos = -1 Then
             BindingNavigatorAddNewItem.PerformClick()
@@ -562,7 +563,7 @@ Partial Public Class StudentDemographic
         End Try
     End Sub
 
-    Private Sub dgvStudentBehaviorOnGoal_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvStudentBehaviorOnGoal_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvStudentBehaviorOnGoals.SelectionChanged
 
         Try
             Dim currentStudent As DataRowView = Me.StudentBindingSource.Current
@@ -579,7 +580,7 @@ Partial Public Class StudentDemographic
 
     End Sub
 
-    Private Sub dgvStudentBehaviorOnObjective_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvStudentBehaviorOnObjective_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvStudentBehaviorOnObjectives.SelectionChanged
 
         Dim currentStudent As DataRowView = Me.StudentBindingSource.Current
         Dim currentStudentBehavior As DataRowView = Me.StudentBehaviorBindingSource.Current
@@ -593,7 +594,7 @@ Partial Public Class StudentDemographic
 
     End Sub
 
-    Private Sub dgvStudentBehaviorOnIntervention_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub dgvStudentBehaviorOnIntervention_SelectionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles dgvStudentBehaviorOnInterventions.SelectionChanged
         Dim currentStudent As DataRowView = Me.StudentBindingSource.Current
         Dim currentStudentBehavior As DataRowView = Me.StudentBehaviorBindingSource.Current
 
