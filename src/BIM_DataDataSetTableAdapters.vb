@@ -98,9 +98,18 @@ Namespace BIM_DataDataSetTableAdapters
                 adapter.InsertCommand = SourceCommand("INSERT INTO [" & _tableName & "] ([" & String.Join("], [", names) & "]) VALUES (" & String.Join(", ", From name In names Select "?") & ")", names, New String() {})
                 adapter.UpdateCommand = SourceCommand("UPDATE [" & _tableName & "] SET " & String.Join(", ", From name In names Select "[" & name & "] = ?") & " WHERE " & whereKeys, names, _keyColumns)
                 adapter.DeleteCommand = SourceCommand("DELETE FROM [" & _tableName & "] WHERE " & whereKeys, New String() {}, _keyColumns)
+                AddHandler adapter.RowUpdated, AddressOf ReadNewID
                 Return adapter.Update(dataTable)
             End Using
         End Function
+
+        '''<summary>Gives an inserted row the ID that the database numbered it with.</summary>
+        Private Sub ReadNewID(ByVal sender As Object, ByVal e As Common.RowUpdatedEventArgs)
+            Dim identity As DataColumn = e.Row.Table.Columns.Cast(Of DataColumn)().FirstOrDefault(Function(column) column.AutoIncrement)
+            If e.StatementType = StatementType.Insert AndAlso e.Status = UpdateStatus.Continue AndAlso identity IsNot Nothing Then
+                e.Row(identity) = New OleDbCommand("SELECT last_insert_rowid()", Me.Connection).ExecuteScalar()
+            End If
+        End Sub
     End Class
 
     '''<summary>

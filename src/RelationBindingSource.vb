@@ -1,31 +1,32 @@
-Imports System.ComponentModel
-
 ''' <summary>
-''' A BindingSource over a relation of another BindingSource's current row, for the relations
-''' that hang below a relation. Mono's BindingSource drops such a DataMember whenever its parent
-''' has no current row (as when there are no students); this one takes it up again as soon as the
-''' parent's rows offer the relation once more.
+''' A BindingSource over the child rows, by a relation, of another BindingSource's current row,
+''' for the relations that hang below a relation (a student behavior's goals, objectives and
+''' interventions). Mono's BindingSource loses such a second-level DataMember, or fails while its
+''' parent moves; this one follows the parent's current row itself.
 ''' </summary>
 Public Class RelationBindingSource
     Inherits BindingSource
 
-    Private _relation As String = ""
+    Private _parent As BindingSource
+    Private _relation As DataRelation
 
-    Public Sub New(ByVal container As IContainer)
+    Public Sub New(ByVal container As System.ComponentModel.IContainer)
         MyBase.New(container)
     End Sub
 
-    Protected Overrides Sub OnDataMemberChanged(ByVal e As EventArgs)
-        If DataMember <> "" Then _relation = DataMember
-        MyBase.OnDataMemberChanged(e)
+    Public Sub Follow(ByVal parent As BindingSource, ByVal relation As DataRelation)
+        _parent = parent
+        _relation = relation
+        AddHandler parent.CurrentChanged, AddressOf ParentCurrentChanged
+        ParentCurrentChanged(parent, EventArgs.Empty)
     End Sub
 
-    Protected Overrides Sub OnListChanged(ByVal e As ListChangedEventArgs)
-        If DataMember = "" AndAlso _relation <> "" AndAlso DataSource IsNot Nothing AndAlso _
-                ListBindingHelper.GetListItemProperties(DataSource).Find(_relation, False) IsNot Nothing Then
-            DataMember = _relation
+    Private Sub ParentCurrentChanged(ByVal sender As Object, ByVal e As EventArgs)
+        Dim parentRow As DataRowView = TryCast(_parent.Current, DataRowView)
+        If parentRow IsNot Nothing AndAlso parentRow.Row.RowState <> DataRowState.Detached Then
+            DataSource = parentRow.CreateChildView(_relation)
         Else
-            MyBase.OnListChanged(e)
+            DataSource = New DataView(_relation.ChildTable, "1 = 0", "", DataViewRowState.CurrentRows)
         End If
     End Sub
 End Class

@@ -235,7 +235,8 @@ Partial Public Class StudentDemographic
     End Sub
 
     Private Sub StudentBindingSource_CurrentChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StudentBindingSource.CurrentChanged
-        ToolStripStudentSearch.ComboBox.SelectedItem = StudentBindingSource.Position
+        ' The search box shows the current student, except a new one that is not saved yet.
+        If StudentBindingSource.Position < ToolStripStudentSearch.ComboBox.Items.Count Then ToolStripStudentSearch.ComboBox.SelectedIndex = StudentBindingSource.Position
     End Sub
 
     Public Property DisplayMember() As String
@@ -250,8 +251,7 @@ Partial Public Class StudentDemographic
 
     Private Sub ToolStripStudentSearch_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripStudentSearch.SelectedIndexChanged
         ' The combo index is used directly as the binding position, so the combo list must stay in
-        ' the same order as StudentBindingSource. With no name chosen (-1) the position stays.
-        If ToolStripStudentSearch.ComboBox.SelectedIndex < 0 Then Exit Sub
+        ' the same order as StudentBindingSource.
         StudentBindingSource.Position = ToolStripStudentSearch.ComboBox.SelectedIndex
     End Sub
 

@@ -504,18 +504,15 @@ Partial Class StudentDemographic
         '
         'StudentBehaviorStudentGoalBindingSource
         '
-        Me.StudentBehaviorStudentGoalBindingSource.DataSource = Me.StudentBehaviorBindingSource
-        Me.StudentBehaviorStudentGoalBindingSource.DataMember = "StudentBehaviorStudentGoal"
+        CType(Me.StudentBehaviorStudentGoalBindingSource, DEMO.RelationBindingSource).Follow(Me.StudentBehaviorBindingSource, Me.BIM_DataDataSet.Relations("StudentBehaviorStudentGoal"))
         '
         'StudentBehaviorStudentObjectiveBindingSource
         '
-        Me.StudentBehaviorStudentObjectiveBindingSource.DataSource = Me.StudentBehaviorBindingSource
-        Me.StudentBehaviorStudentObjectiveBindingSource.DataMember = "StudentBehaviorStudentObjective"
+        CType(Me.StudentBehaviorStudentObjectiveBindingSource, DEMO.RelationBindingSource).Follow(Me.StudentBehaviorBindingSource, Me.BIM_DataDataSet.Relations("StudentBehaviorStudentObjective"))
         '
         'StudentBehaviorStudentInterventionBindingSource
         '
-        Me.StudentBehaviorStudentInterventionBindingSource.DataSource = Me.StudentBehaviorBindingSource
-        Me.StudentBehaviorStudentInterventionBindingSource.DataMember = "StudentBehaviorStudentIntervention"
+        CType(Me.StudentBehaviorStudentInterventionBindingSource, DEMO.RelationBindingSource).Follow(Me.StudentBehaviorBindingSource, Me.BIM_DataDataSet.Relations("StudentBehaviorStudentIntervention"))
         '
         'BehaviorBindingSource
         '

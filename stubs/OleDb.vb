@@ -193,5 +193,11 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbDataAdapter
         Inherits DbDataAdapter
+
+        Public Event RowUpdated(ByVal sender As Object, ByVal e As RowUpdatedEventArgs)
+
+        Protected Overrides Sub OnRowUpdated(ByVal value As RowUpdatedEventArgs)
+            RaiseEvent RowUpdated(Me, value)
+        End Sub
     End Class
 End Namespace
