@@ -35,7 +35,7 @@ Public Class Window
     ''' <summary>Shows a page as a click on its tab does, with the focus inside it.</summary>
     Public Sub Show(ByVal page As TabPage)
         Form.tabBIM.SelectedTab = page
-        page.SelectNextControl(page, True, True, True, True)
+        If Form.tabBIM.SelectedTab Is page AndAlso Not page.ContainsFocus Then page.SelectNextControl(page, True, True, True, True)
         Application.DoEvents()
     End Sub
 

@@ -1,0 +1,169 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports DEMO
+Imports DEMO.BIM_DataDataSetTableAdapters
+
+''' <summary>Jobs 7 to 11: a student's behaviors, goals, objectives and interventions.</summary>
+Public Class PlanPagesTests
+    Implements IDisposable
+
+    Private ReadOnly window As New Window()
+    Private ReadOnly studentID As Integer = Seed.Student("Adams")
+    Private ReadOnly behaviorID As Integer = Seed.Behavior(1)
+    Private ReadOnly otherID As Integer = Seed.Behavior(2)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        window.Dispose()
+    End Sub
+
+    Private Shared Sub DoubleClick(ByVal grid As DataGridView)
+        GetType(Control).GetMethod("OnDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
+    End Sub
+
+    Private Function Links() As BIM_DataDataSet.StudentBehaviorDataTable
+        Return Seed.Stored(Of BIM_DataDataSet.StudentBehaviorDataTable)(AddressOf New StudentBehaviorTableAdapter().Fill)
+    End Function
+
+    ''' <summary>The student has behavior 1, whose plan has items 1 and 2; behavior 2 has item 1.</summary>
+    Private Function OpenWithPlan() As StudentDemographic
+        Seed.Plan(behaviorID, 1)
+        Seed.Plan(behaviorID, 2)
+        Seed.Plan(otherID, 1)
+        Seed.Link(studentID, behaviorID)
+        Return window.Open()
+    End Function
+
+    <Fact>
+    Public Sub TheBehaviorsPageGivesAndTakesAStudentsBehaviors()
+        Dim form = window.Open()
+        window.Show(form.pgeStudentBehaviors)
+        Assert.Equal(2, form.stdBehaviorDataGridView.Rows.Count)
+
+        window.Pick(form.stdBehaviorDataGridView, 1)
+        form.btnAddStudentBehavior.PerformClick()
+
+        Assert.Equal({otherID}, From row In Links() Select row.BehaviorID)
+        Assert.Equal("Behavior 2", form.StudentBehaviorDataGridView1.Rows(0).Cells(1).Value)
+        Assert.True(form.StudentBehaviorDataGridView1.Rows(0).Selected)
+        Assert.Equal(1, form.stdBehaviorDataGridView.Rows.Count)
+
+        DoubleClick(form.stdBehaviorDataGridView)
+        Assert.Equal(2, Links().Count)
+        Assert.Equal(0, form.stdBehaviorDataGridView.Rows.Count)
+
+        window.Pick(form.StudentBehaviorDataGridView1, 0)
+        form.btnRemoveStudentBehavior.PerformClick()
+
+        Assert.StartsWith("Deleting a behavior will also delete", window.Messages.Single())
+        Assert.Equal(1, Links().Count)
+        Assert.Equal(1, form.StudentBehaviorDataGridView1.Rows.Count)
+        Assert.Equal(1, form.stdBehaviorDataGridView.Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub WithNoStudentTheBehaviorsPageSendsBackToStudents()
+        Dim form = window.Open()
+        form.BindingNavigatorDeleteItem.PerformClick()
+
+        window.Show(form.pgeStudentBehaviors)
+
+        Assert.Equal("No Student has been added/selected.  You must select a Student before working with Behaviors.", window.Messages.Last())
+        Assert.Same(form.pgeStudents, form.tabBIM.SelectedTab)
+    End Sub
+
+    <Fact>
+    Public Sub TheGoalsPageGivesAndTakesTheGoalsOfTheStudentsBehavior()
+        Dim form = OpenWithPlan()
+        window.Show(form.pgeStudentGoal)
+        Assert.Equal({"Goal 1", "Goal 2"}, From row As DataGridViewRow In form.stdGoalDataGridView.Rows Select row.Cells(2).Value)
+
+        window.Pick(form.stdGoalDataGridView, 1)
+        form.btnAddGoal.PerformClick()
+
+        Assert.Equal({"Goal 2"}, From row As DataGridViewRow In form.StudentGoalDataGridView.Rows Select row.Cells(1).Value)
+        Assert.Equal({"Goal 1"}, From row As DataGridViewRow In form.stdGoalDataGridView.Rows Select row.Cells(2).Value)
+        DoubleClick(form.stdGoalDataGridView)
+        Assert.Equal(2, form.StudentGoalDataGridView.Rows.Count)
+
+        window.Pick(form.StudentGoalDataGridView, 0)
+        window.Find(Of Button)("btnRemoveGoal").PerformClick()
+
+        Assert.Equal(1, form.StudentGoalDataGridView.Rows.Count)
+        Assert.Equal(1, Seed.Stored(Of BIM_DataDataSet.StudentGoalDataTable)(AddressOf New StudentGoalTableAdapter().FillByGoalDetails).Count)
+        Assert.Empty(window.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub WithNoBehaviorTheGoalsPageSendsBackToBehaviors()
+        Dim form = window.Open()
+
+        window.Show(form.pgeStudentGoal)
+
+        Assert.Equal({"No Student Behavior has been selected.  You must select a Behavior before working with Goals."}, window.Messages)
+        Assert.Same(form.pgeStudentBehaviors, form.tabBIM.SelectedTab)
+    End Sub
+
+    <Fact>
+    Public Sub TheObjectivesPageGivesAndTakesTheObjectivesOfTheStudentsBehavior()
+        Dim form = OpenWithPlan()
+        window.Show(form.pgeStudentObjective)
+        Assert.Equal(2, form.stdObjectiveDataGridView.Rows.Count)
+
+        window.Pick(form.stdObjectiveDataGridView, 0)
+        form.btnAddObjectives.PerformClick()
+        Assert.Equal({"Objective 1"}, From row As DataGridViewRow In form.StudentObjectiveDataGridView.Rows Select row.Cells(1).Value)
+        DoubleClick(form.stdObjectiveDataGridView)
+        Assert.Equal(2, form.StudentObjectiveDataGridView.Rows.Count)
+
+        window.Pick(form.StudentObjectiveDataGridView, 0, 1)
+        window.Find(Of Button)("btnRemoveObjectives").PerformClick()
+
+        Assert.Equal(0, form.StudentObjectiveDataGridView.Rows.Count)
+        Assert.Equal(2, form.stdObjectiveDataGridView.Rows.Count)
+        Assert.Empty(window.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub TheInterventionsPageGivesInterventionsWithTheChosenDate()
+        Dim form = OpenWithPlan()
+        window.Show(form.pgeStudentIntervention)
+        Assert.Equal(2, form.stdInterventionDataGridView.Rows.Count)
+        form.dtInterventionDate.Value = #2/1/2025#
+
+        window.Pick(form.stdInterventionDataGridView, 0)
+        form.btnAddIntervention.PerformClick()
+
+        Dim stored = Seed.Only(Of BIM_DataDataSet.StudentInterventionRow)(Seed.Stored(Of BIM_DataDataSet.StudentInterventionDataTable)(AddressOf New StudentInterventionTableAdapter().FillByInterventionDetails))
+        Assert.Equal(#2/1/2025#, stored.InterventionDate.Date)
+        Assert.False(stored.InterventionOutcome)
+        Assert.Equal({"Intervention 1"}, From row As DataGridViewRow In form.StudentInterventionDataGridView1.Rows Select row.Cells(1).Value)
+        DoubleClick(form.stdInterventionDataGridView)
+        Assert.Equal(2, form.StudentInterventionDataGridView1.Rows.Count)
+
+        window.Pick(form.StudentInterventionDataGridView1, 1)
+        window.Find(Of Button)("btnRemoveIntervention").PerformClick()
+
+        Assert.Equal({"Intervention 1"}, From row As DataGridViewRow In form.StudentInterventionDataGridView1.Rows Select row.Cells(1).Value)
+        Assert.Empty(window.Messages)
+    End Sub
+
+    <Fact>
+    Public Sub ThePageButtonsChangePages()
+        Dim form = OpenWithPlan()
+        Dim steps = New Dictionary(Of String, TabPage) From {
+            {"btnGoToStudentBehaviors", form.pgeStudentBehaviors}, {"btnGoToStudentGoals", form.pgeStudentGoal},
+            {"btnGoToStudentObjectives", form.pgeStudentObjective}, {"btnGoToStudentInterventions", form.pgeStudentIntervention},
+            {"btnGoToReports", form.pgeReports}, {"btnGoToStudents", form.pgeStudents}, {"btnAddCustomBehaviorFromStudentBehavior", form.pgeCustom},
+            {"btnAddCustomGoalFromStudentGoals", form.pgeCustom}, {"btnAddCustomObjectivesFromStudentObjectives", form.pgeCustom},
+            {"btnAddCustomInterventionsFromStudentInterventions", form.pgeCustom}, {"btnGoToStudentBehaviorsFromGoals", form.pgeStudentBehaviors},
+            {"btnGoToStudentBehaviorsFromObjectives", form.pgeStudentBehaviors}, {"btnReturnToStudentBehaviorFromInterventions", form.pgeStudentBehaviors}}
+
+        For Each [step] In steps
+            Dim button = window.Find(Of Button)([step].Key)
+            window.Show(CType(button.Parent, TabPage))
+            button.PerformClick()
+            Assert.Same([step].Value, form.tabBIM.SelectedTab)
+        Next
+        Assert.Empty(window.Messages)
+    End Sub
+End Class
