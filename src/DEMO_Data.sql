@@ -1,8 +1,6 @@
 -- DEMO_Data.mdb: the tables and columns of BIM_DataDataSet, keyed as its constraints. IDs are
 -- numbered by the database. Deleting a student deletes its behaviors, and deleting a student's
 -- behavior deletes its goals, objectives and interventions. The tables start empty.
-PRAGMA journal_mode = WAL;
-
 CREATE TABLE Behavior (
     BehaviorID INTEGER PRIMARY KEY AUTOINCREMENT,
     BehaviorNumber SMALLINT,

@@ -286,7 +286,7 @@ Partial Public Class StudentDemographic
         ' Setting CurrentCell on the bound grid moves the binding position to the last row,
         ' replacing the position restored above. With no rows, GetLastRow returns -1 and the row
         ' index fails into the error label.
-        CustomBehaviorDataGridView.CurrentCell = CustomBehaviorDataGridView.Rows(CustomBehaviorDataGridView.Rows.GetLastRow(DataGridViewElementStates.None)).Cells(0)
+        CustomBehaviorDataGridView.CurrentCell = CustomBehaviorDataGridView.Rows(CustomBehaviorDataGridView.Rows.GetLastRow(DataGridViewElementStates.Visible)).Cells(0)
         CustomBehaviorDataGridView.Focus()
 
         tabCustom.Update()
@@ -411,7 +411,7 @@ EDIT_CUSTOMBEHAVIOR_ERR:
 
         ' As with behaviors, this moves the binding position to the last grid row and fails when
         ' the grid is empty.
-        GoalDataGridView.CurrentCell = GoalDataGridView.Rows(GoalDataGridView.Rows.GetLastRow(DataGridViewElementStates.None)).Cells(0)
+        GoalDataGridView.CurrentCell = GoalDataGridView.Rows(GoalDataGridView.Rows.GetLastRow(DataGridViewElementStates.Visible)).Cells(0)
         GoalDataGridView.Focus()
 
         tabCustom.Update()
@@ -560,7 +560,7 @@ UPDATE_GOAL_ERR:
 
         ' Moves the binding position to the last objective row; an empty grid makes the index fail
         ' into the error label.
-        ObjectiveDataGridView.CurrentCell = ObjectiveDataGridView.Rows(ObjectiveDataGridView.Rows.GetLastRow(DataGridViewElementStates.None)).Cells(0)
+        ObjectiveDataGridView.CurrentCell = ObjectiveDataGridView.Rows(ObjectiveDataGridView.Rows.GetLastRow(DataGridViewElementStates.Visible)).Cells(0)
         ObjectiveDataGridView.Focus()
         tabCustom.Update()
         Exit Sub

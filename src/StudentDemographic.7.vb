@@ -109,7 +109,7 @@ Partial Public Class StudentDemographic
 
         ' Selects the last grid row so the newest entry is current. If the grid is empty the index
         ' is -1, and the error lands in ErrorHandler.
-        InterventionDataGridView.CurrentCell = InterventionDataGridView.Rows(InterventionDataGridView.Rows.GetLastRow(DataGridViewElementStates.None)).Cells(0)
+        InterventionDataGridView.CurrentCell = InterventionDataGridView.Rows(InterventionDataGridView.Rows.GetLastRow(DataGridViewElementStates.Visible)).Cells(0)
 
         InterventionDataGridView.Focus()
         tabCustom.Update()

@@ -1,7 +1,8 @@
 ' Stand-in for the Jet OLE DB provider (System.Data.OleDb), which Mono does not implement and
 ' which cannot be had here. The same class names over SQLite through Mono.Data.Sqlite, with only
 ' the members that DEMO calls. Like Jet, a connection opens only an existing database file, takes
-' "?" parameters by position and enforces the database's relations.
+' "?" parameters by position, enforces the database's relations and lets one connection write
+' while another reads (SQLite's write-ahead log).
 Imports System.Data.Common
 Imports Mono.Data.Sqlite
 
@@ -36,7 +37,7 @@ Namespace Global.System.Data.OleDb
             If Not IO.File.Exists(DataSource) Then
                 Throw New IO.FileNotFoundException("Could not find file '" & DataSource & "'.", DataSource)
             End If
-            Inner = New SqliteConnection("Data Source=" & DataSource & ";Version=3")
+            Inner = New SqliteConnection("Data Source=" & DataSource & ";Version=3;Journal Mode=WAL")
             Inner.Open()
             Using pragma As SqliteCommand = Inner.CreateCommand()
                 pragma.CommandText = "PRAGMA foreign_keys = ON"
