@@ -509,7 +509,7 @@ ErrHandler:
                 End If
             Next
             ' Trim drops the trailing vbLf after the last item.
-            rchText.Text = Trim(rchText.Text)
+            rchText.Text = rchText.Text.Trim()
 
             Return varValue
         Catch ex As Exception

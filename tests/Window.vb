@@ -28,6 +28,12 @@ Public Class Window
         Return Form
     End Function
 
+    ''' <summary>What the report window that the program opened shows.</summary>
+    Public Function Report() As String
+        Dim preview As ReportPreview = Application.OpenForms.OfType(Of ReportPreview)().Last()
+        Return preview.CrystalReportViewer1.Text
+    End Function
+
     Public Function Find(Of T As Control)(ByVal name As String) As T
         Return CType(Form.Controls.Find(name, True)(0), T)
     End Function
@@ -39,8 +45,17 @@ Public Class Window
         Application.DoEvents()
     End Sub
 
+    ''' <summary>Moves the focus, and lets the window raise its Leave and Enter events.</summary>
+    Public Sub Focus(ByVal control As Control)
+        control.Focus()
+        For wait As Integer = 1 To 5
+            Threading.Thread.Sleep(20)
+            Application.DoEvents()
+        Next
+    End Sub
+
     Public Sub Type(ByVal box As Control, ByVal text As String)
-        box.Focus()
+        Focus(box)
         box.Text = text
     End Sub
 
@@ -70,7 +85,9 @@ Public Class Window
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        If Form IsNot Nothing AndAlso Not Form.IsDisposed Then Form.Close()
+        For Each open As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
+            open.Close()
+        Next
         answering.Dispose()
     End Sub
 End Class
