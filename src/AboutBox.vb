@@ -13,7 +13,7 @@ Public NotInheritable Class AboutBox
         Me.MinimizeBox = False
         Me.ShowInTaskbar = False
         Me.StartPosition = FormStartPosition.CenterParent
-        Me.ClientSize = New Size(360, 170)
+        Me.ClientSize = New Size(520, 170)
         Dim top As Integer = 12
         For Each line As Label In New Label() {LabelProductName, LabelVersion, LabelCompanyName, LabelDescription}
             line.AutoSize = True
@@ -23,7 +23,7 @@ Public NotInheritable Class AboutBox
         Next
         Me.OKButton.Text = "OK"
         Me.OKButton.DialogResult = DialogResult.OK
-        Me.OKButton.Location = New Point(273, 135)
+        Me.OKButton.Location = New Point(433, 135)
         Me.Controls.Add(Me.OKButton)
         Me.AcceptButton = Me.OKButton
         Me.CancelButton = Me.OKButton

@@ -232,67 +232,67 @@ Partial Class StudentDemographic
         Me.stdBehaviorDataGridView = New System.Windows.Forms.DataGridView
         Me.DataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn2 = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.DataGridViewTextBoxColumn3 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.btnAddStudentBehavior = New System.Windows.Forms.Button
         Me.btnRemoveStudentBehavior = New System.Windows.Forms.Button
         Label20 = New System.Windows.Forms.Label
         Me.StudentBehaviorDataGridView1 = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn4 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn5 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.btnGoToStudents = New System.Windows.Forms.Button
         Me.btnAddCustomBehaviorFromStudentBehavior = New System.Windows.Forms.Button
         Me.btnGoToStudentGoals = New System.Windows.Forms.Button
         Label21 = New System.Windows.Forms.Label
         Me.dgvStudentBehaviorOnGoals = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn6 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn7 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Label22 = New System.Windows.Forms.Label
         Me.stdGoalDataGridView = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn8 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn9 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn10 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.btnAddGoal = New System.Windows.Forms.Button
         Me.btnRemoveGoal = New System.Windows.Forms.Button
         Label23 = New System.Windows.Forms.Label
         Me.StudentGoalDataGridView = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn11 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn12 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn13 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.btnGoToStudentBehaviorsFromGoals = New System.Windows.Forms.Button
         Me.btnAddCustomGoalFromStudentGoals = New System.Windows.Forms.Button
         Me.btnGoToStudentObjectives = New System.Windows.Forms.Button
         Label24 = New System.Windows.Forms.Label
         Me.dgvStudentBehaviorOnObjectives = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn13 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn14 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn15 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Label25 = New System.Windows.Forms.Label
         Me.stdObjectiveDataGridView = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn15 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn16 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn17 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn18 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.btnAddObjectives = New System.Windows.Forms.Button
         Me.btnRemoveObjectives = New System.Windows.Forms.Button
         Label26 = New System.Windows.Forms.Label
         Me.StudentObjectiveDataGridView = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn18 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn19 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn20 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.btnGoToStudentBehaviorsFromObjectives = New System.Windows.Forms.Button
         Me.btnAddCustomObjectivesFromStudentObjectives = New System.Windows.Forms.Button
         Me.btnGoToStudentInterventions = New System.Windows.Forms.Button
         Label27 = New System.Windows.Forms.Label
         Me.dgvStudentBehaviorOnInterventions = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn20 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn21 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn22 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Label28 = New System.Windows.Forms.Label
         Me.stdInterventionDataGridView = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn22 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn23 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn24 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn25 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.btnAddIntervention = New System.Windows.Forms.Button
         Me.btnRemoveIntervention = New System.Windows.Forms.Button
         Label29 = New System.Windows.Forms.Label
         Me.StudentInterventionDataGridView1 = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn25 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.DataGridViewTextBoxColumn26 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn29 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.InterventionDateDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.btnReturnToStudentBehaviorFromInterventions = New System.Windows.Forms.Button
         Me.btnAddCustomInterventionsFromStudentInterventions = New System.Windows.Forms.Button
@@ -305,8 +305,8 @@ Partial Class StudentDemographic
         Me.txtRptStudentFirstName = New System.Windows.Forms.TextBox
         Me.pnlStudentHistory = New System.Windows.Forms.Panel
         Me.dgvStudentBehaviorOnStudentHistory = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn27 = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.DataGridViewTextBoxColumn28 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn30 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn31 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.gbParentConcern = New System.Windows.Forms.GroupBox
         Me.rbHistoryConcernYes = New System.Windows.Forms.RadioButton
         Me.rbHistoryConcernNo = New System.Windows.Forms.RadioButton
@@ -321,8 +321,8 @@ Partial Class StudentDemographic
         Me.txtHearingScreening = New System.Windows.Forms.TextBox
         Label36 = New System.Windows.Forms.Label
         Me.dgvStudentInterventionOnStudentHistory = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn29 = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.DataGridViewTextBoxColumn30 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn32 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn33 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Me.InterventionDecisionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
         Label37 = New System.Windows.Forms.Label
         Me.txtInterventionDecision = New System.Windows.Forms.TextBox
@@ -332,8 +332,8 @@ Partial Class StudentDemographic
         Me.btnViewInterventionStrategiesRpt = New System.Windows.Forms.Button
         Me.pnlBehaviorAssessment = New DEMO.EnterFromOutsidePanel
         Me.dgvStudentBehaviorOnAssessment = New System.Windows.Forms.DataGridView
-        Me.DataGridViewTextBoxColumn31 = New System.Windows.Forms.DataGridViewTextBoxColumn
-        Me.DataGridViewTextBoxColumn32 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn34 = New System.Windows.Forms.DataGridViewTextBoxColumn
+        Me.DataGridViewTextBoxColumn35 = New System.Windows.Forms.DataGridViewTextBoxColumn
         Label38 = New System.Windows.Forms.Label
         Me.StudentIDTextBox = New System.Windows.Forms.TextBox
         Label39 = New System.Windows.Forms.Label
@@ -1235,7 +1235,7 @@ Partial Class StudentDemographic
         '
         'stdBehaviorDataGridView
         '
-        Me.stdBehaviorDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})
+        Me.stdBehaviorDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn4})
         Me.stdBehaviorDataGridView.AllowUserToAddRows = False
         Me.stdBehaviorDataGridView.AllowUserToDeleteRows = False
         Me.stdBehaviorDataGridView.AutoGenerateColumns = False
@@ -1265,16 +1265,12 @@ Partial Class StudentDemographic
         Me.DataGridViewTextBoxColumn2.Name = "DataGridViewTextBoxColumn2"
         Me.DataGridViewTextBoxColumn2.ReadOnly = True
         '
-        'DataGridViewTextBoxColumn3
+        'DataGridViewTextBoxColumn4
         '
-        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn3.HeaderText = "Behavior"
-        Me.DataGridViewTextBoxColumn3.HeaderText = "Goal"
-        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
-        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
-        Me.DataGridViewTextBoxColumn3.ReadOnly = True
-        Me.DataGridViewTextBoxColumn3.ReadOnly = True
+        Me.DataGridViewTextBoxColumn4.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn4.HeaderText = "Behavior"
+        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
+        Me.DataGridViewTextBoxColumn4.ReadOnly = True
         '
         'btnAddStudentBehavior
         '
@@ -1304,7 +1300,7 @@ Partial Class StudentDemographic
         '
         'StudentBehaviorDataGridView1
         '
-        Me.StudentBehaviorDataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn4, Me.DataGridViewTextBoxColumn5})
+        Me.StudentBehaviorDataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6})
         Me.StudentBehaviorDataGridView1.AllowUserToAddRows = False
         Me.StudentBehaviorDataGridView1.AllowUserToDeleteRows = False
         Me.StudentBehaviorDataGridView1.AutoGenerateColumns = False
@@ -1318,20 +1314,20 @@ Partial Class StudentDemographic
         Me.StudentBehaviorDataGridView1.Size = New System.Drawing.Size(450, 550)
         Me.StudentBehaviorDataGridView1.TabIndex = 5
         '
-        'DataGridViewTextBoxColumn4
-        '
-        Me.DataGridViewTextBoxColumn4.DataPropertyName = "BehaviorNumber"
-        Me.DataGridViewTextBoxColumn4.FillWeight = 20
-        Me.DataGridViewTextBoxColumn4.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn4.Name = "DataGridViewTextBoxColumn4"
-        Me.DataGridViewTextBoxColumn4.ReadOnly = True
-        '
         'DataGridViewTextBoxColumn5
         '
-        Me.DataGridViewTextBoxColumn5.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn5.HeaderText = "Behavior"
+        Me.DataGridViewTextBoxColumn5.DataPropertyName = "BehaviorNumber"
+        Me.DataGridViewTextBoxColumn5.FillWeight = 20
+        Me.DataGridViewTextBoxColumn5.HeaderText = "No."
         Me.DataGridViewTextBoxColumn5.Name = "DataGridViewTextBoxColumn5"
         Me.DataGridViewTextBoxColumn5.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn6
+        '
+        Me.DataGridViewTextBoxColumn6.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn6.HeaderText = "Behavior"
+        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
+        Me.DataGridViewTextBoxColumn6.ReadOnly = True
         '
         'btnGoToStudents
         '
@@ -1370,7 +1366,7 @@ Partial Class StudentDemographic
         '
         'dgvStudentBehaviorOnGoals
         '
-        Me.dgvStudentBehaviorOnGoals.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7})
+        Me.dgvStudentBehaviorOnGoals.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn7, Me.DataGridViewTextBoxColumn8})
         Me.dgvStudentBehaviorOnGoals.AllowUserToAddRows = False
         Me.dgvStudentBehaviorOnGoals.AllowUserToDeleteRows = False
         Me.dgvStudentBehaviorOnGoals.AutoGenerateColumns = False
@@ -1384,20 +1380,20 @@ Partial Class StudentDemographic
         Me.dgvStudentBehaviorOnGoals.Size = New System.Drawing.Size(1000, 150)
         Me.dgvStudentBehaviorOnGoals.TabIndex = 1
         '
-        'DataGridViewTextBoxColumn6
-        '
-        Me.DataGridViewTextBoxColumn6.DataPropertyName = "BehaviorNumber"
-        Me.DataGridViewTextBoxColumn6.FillWeight = 20
-        Me.DataGridViewTextBoxColumn6.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn6.Name = "DataGridViewTextBoxColumn6"
-        Me.DataGridViewTextBoxColumn6.ReadOnly = True
-        '
         'DataGridViewTextBoxColumn7
         '
-        Me.DataGridViewTextBoxColumn7.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn7.HeaderText = "Behavior"
+        Me.DataGridViewTextBoxColumn7.DataPropertyName = "BehaviorNumber"
+        Me.DataGridViewTextBoxColumn7.FillWeight = 20
+        Me.DataGridViewTextBoxColumn7.HeaderText = "No."
         Me.DataGridViewTextBoxColumn7.Name = "DataGridViewTextBoxColumn7"
         Me.DataGridViewTextBoxColumn7.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn8
+        '
+        Me.DataGridViewTextBoxColumn8.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn8.HeaderText = "Behavior"
+        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
+        Me.DataGridViewTextBoxColumn8.ReadOnly = True
         '
         'Label22
         '
@@ -1409,7 +1405,7 @@ Partial Class StudentDemographic
         '
         'stdGoalDataGridView
         '
-        Me.stdGoalDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn8, Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10})
+        Me.stdGoalDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn9, Me.DataGridViewTextBoxColumn10, Me.DataGridViewTextBoxColumn11})
         Me.stdGoalDataGridView.AllowUserToAddRows = False
         Me.stdGoalDataGridView.AllowUserToDeleteRows = False
         Me.stdGoalDataGridView.AutoGenerateColumns = False
@@ -1423,28 +1419,28 @@ Partial Class StudentDemographic
         Me.stdGoalDataGridView.Size = New System.Drawing.Size(450, 370)
         Me.stdGoalDataGridView.TabIndex = 3
         '
-        'DataGridViewTextBoxColumn8
-        '
-        Me.DataGridViewTextBoxColumn8.DataPropertyName = "GoalNumber"
-        Me.DataGridViewTextBoxColumn8.FillWeight = 20
-        Me.DataGridViewTextBoxColumn8.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn8.Name = "DataGridViewTextBoxColumn8"
-        Me.DataGridViewTextBoxColumn8.ReadOnly = True
-        '
         'DataGridViewTextBoxColumn9
         '
-        Me.DataGridViewTextBoxColumn9.DataPropertyName = "Custom"
+        Me.DataGridViewTextBoxColumn9.DataPropertyName = "GoalNumber"
         Me.DataGridViewTextBoxColumn9.FillWeight = 20
-        Me.DataGridViewTextBoxColumn9.HeaderText = "C"
+        Me.DataGridViewTextBoxColumn9.HeaderText = "No."
         Me.DataGridViewTextBoxColumn9.Name = "DataGridViewTextBoxColumn9"
         Me.DataGridViewTextBoxColumn9.ReadOnly = True
         '
         'DataGridViewTextBoxColumn10
         '
-        Me.DataGridViewTextBoxColumn10.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn10.HeaderText = "Goal"
+        Me.DataGridViewTextBoxColumn10.DataPropertyName = "Custom"
+        Me.DataGridViewTextBoxColumn10.FillWeight = 20
+        Me.DataGridViewTextBoxColumn10.HeaderText = "C"
         Me.DataGridViewTextBoxColumn10.Name = "DataGridViewTextBoxColumn10"
         Me.DataGridViewTextBoxColumn10.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn11
+        '
+        Me.DataGridViewTextBoxColumn11.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn11.HeaderText = "Goal"
+        Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
+        Me.DataGridViewTextBoxColumn11.ReadOnly = True
         '
         'btnAddGoal
         '
@@ -1474,7 +1470,7 @@ Partial Class StudentDemographic
         '
         'StudentGoalDataGridView
         '
-        Me.StudentGoalDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn11, Me.DataGridViewTextBoxColumn12})
+        Me.StudentGoalDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn12, Me.DataGridViewTextBoxColumn13})
         Me.StudentGoalDataGridView.AllowUserToAddRows = False
         Me.StudentGoalDataGridView.AllowUserToDeleteRows = False
         Me.StudentGoalDataGridView.AutoGenerateColumns = False
@@ -1488,20 +1484,20 @@ Partial Class StudentDemographic
         Me.StudentGoalDataGridView.Size = New System.Drawing.Size(450, 370)
         Me.StudentGoalDataGridView.TabIndex = 7
         '
-        'DataGridViewTextBoxColumn11
-        '
-        Me.DataGridViewTextBoxColumn11.DataPropertyName = "GoalNumber"
-        Me.DataGridViewTextBoxColumn11.FillWeight = 20
-        Me.DataGridViewTextBoxColumn11.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn11.Name = "DataGridViewTextBoxColumn11"
-        Me.DataGridViewTextBoxColumn11.ReadOnly = True
-        '
         'DataGridViewTextBoxColumn12
         '
-        Me.DataGridViewTextBoxColumn12.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn12.HeaderText = "Goal"
+        Me.DataGridViewTextBoxColumn12.DataPropertyName = "GoalNumber"
+        Me.DataGridViewTextBoxColumn12.FillWeight = 20
+        Me.DataGridViewTextBoxColumn12.HeaderText = "No."
         Me.DataGridViewTextBoxColumn12.Name = "DataGridViewTextBoxColumn12"
         Me.DataGridViewTextBoxColumn12.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn13
+        '
+        Me.DataGridViewTextBoxColumn13.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn13.HeaderText = "Goal"
+        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
+        Me.DataGridViewTextBoxColumn13.ReadOnly = True
         '
         'btnGoToStudentBehaviorsFromGoals
         '
@@ -1540,7 +1536,7 @@ Partial Class StudentDemographic
         '
         'dgvStudentBehaviorOnObjectives
         '
-        Me.dgvStudentBehaviorOnObjectives.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn13, Me.DataGridViewTextBoxColumn14})
+        Me.dgvStudentBehaviorOnObjectives.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn14, Me.DataGridViewTextBoxColumn15})
         Me.dgvStudentBehaviorOnObjectives.AllowUserToAddRows = False
         Me.dgvStudentBehaviorOnObjectives.AllowUserToDeleteRows = False
         Me.dgvStudentBehaviorOnObjectives.AutoGenerateColumns = False
@@ -1554,20 +1550,20 @@ Partial Class StudentDemographic
         Me.dgvStudentBehaviorOnObjectives.Size = New System.Drawing.Size(1000, 150)
         Me.dgvStudentBehaviorOnObjectives.TabIndex = 1
         '
-        'DataGridViewTextBoxColumn13
-        '
-        Me.DataGridViewTextBoxColumn13.DataPropertyName = "BehaviorNumber"
-        Me.DataGridViewTextBoxColumn13.FillWeight = 20
-        Me.DataGridViewTextBoxColumn13.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn13.Name = "DataGridViewTextBoxColumn13"
-        Me.DataGridViewTextBoxColumn13.ReadOnly = True
-        '
         'DataGridViewTextBoxColumn14
         '
-        Me.DataGridViewTextBoxColumn14.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn14.HeaderText = "Behavior"
+        Me.DataGridViewTextBoxColumn14.DataPropertyName = "BehaviorNumber"
+        Me.DataGridViewTextBoxColumn14.FillWeight = 20
+        Me.DataGridViewTextBoxColumn14.HeaderText = "No."
         Me.DataGridViewTextBoxColumn14.Name = "DataGridViewTextBoxColumn14"
         Me.DataGridViewTextBoxColumn14.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn15
+        '
+        Me.DataGridViewTextBoxColumn15.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn15.HeaderText = "Behavior"
+        Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
+        Me.DataGridViewTextBoxColumn15.ReadOnly = True
         '
         'Label25
         '
@@ -1579,7 +1575,7 @@ Partial Class StudentDemographic
         '
         'stdObjectiveDataGridView
         '
-        Me.stdObjectiveDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn15, Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17})
+        Me.stdObjectiveDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn16, Me.DataGridViewTextBoxColumn17, Me.DataGridViewTextBoxColumn18})
         Me.stdObjectiveDataGridView.AllowUserToAddRows = False
         Me.stdObjectiveDataGridView.AllowUserToDeleteRows = False
         Me.stdObjectiveDataGridView.AutoGenerateColumns = False
@@ -1593,28 +1589,28 @@ Partial Class StudentDemographic
         Me.stdObjectiveDataGridView.Size = New System.Drawing.Size(450, 370)
         Me.stdObjectiveDataGridView.TabIndex = 3
         '
-        'DataGridViewTextBoxColumn15
-        '
-        Me.DataGridViewTextBoxColumn15.DataPropertyName = "ObjectiveNumber"
-        Me.DataGridViewTextBoxColumn15.FillWeight = 20
-        Me.DataGridViewTextBoxColumn15.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn15.Name = "DataGridViewTextBoxColumn15"
-        Me.DataGridViewTextBoxColumn15.ReadOnly = True
-        '
         'DataGridViewTextBoxColumn16
         '
-        Me.DataGridViewTextBoxColumn16.DataPropertyName = "Custom"
+        Me.DataGridViewTextBoxColumn16.DataPropertyName = "ObjectiveNumber"
         Me.DataGridViewTextBoxColumn16.FillWeight = 20
-        Me.DataGridViewTextBoxColumn16.HeaderText = "C"
+        Me.DataGridViewTextBoxColumn16.HeaderText = "No."
         Me.DataGridViewTextBoxColumn16.Name = "DataGridViewTextBoxColumn16"
         Me.DataGridViewTextBoxColumn16.ReadOnly = True
         '
         'DataGridViewTextBoxColumn17
         '
-        Me.DataGridViewTextBoxColumn17.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn17.HeaderText = "Objective"
+        Me.DataGridViewTextBoxColumn17.DataPropertyName = "Custom"
+        Me.DataGridViewTextBoxColumn17.FillWeight = 20
+        Me.DataGridViewTextBoxColumn17.HeaderText = "C"
         Me.DataGridViewTextBoxColumn17.Name = "DataGridViewTextBoxColumn17"
         Me.DataGridViewTextBoxColumn17.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn18
+        '
+        Me.DataGridViewTextBoxColumn18.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn18.HeaderText = "Objective"
+        Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
+        Me.DataGridViewTextBoxColumn18.ReadOnly = True
         '
         'btnAddObjectives
         '
@@ -1644,7 +1640,7 @@ Partial Class StudentDemographic
         '
         'StudentObjectiveDataGridView
         '
-        Me.StudentObjectiveDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn18, Me.DataGridViewTextBoxColumn19})
+        Me.StudentObjectiveDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn19, Me.DataGridViewTextBoxColumn20})
         Me.StudentObjectiveDataGridView.AllowUserToAddRows = False
         Me.StudentObjectiveDataGridView.AllowUserToDeleteRows = False
         Me.StudentObjectiveDataGridView.AutoGenerateColumns = False
@@ -1658,20 +1654,20 @@ Partial Class StudentDemographic
         Me.StudentObjectiveDataGridView.Size = New System.Drawing.Size(450, 370)
         Me.StudentObjectiveDataGridView.TabIndex = 7
         '
-        'DataGridViewTextBoxColumn18
-        '
-        Me.DataGridViewTextBoxColumn18.DataPropertyName = "ObjectiveNumber"
-        Me.DataGridViewTextBoxColumn18.FillWeight = 20
-        Me.DataGridViewTextBoxColumn18.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn18.Name = "DataGridViewTextBoxColumn18"
-        Me.DataGridViewTextBoxColumn18.ReadOnly = True
-        '
         'DataGridViewTextBoxColumn19
         '
-        Me.DataGridViewTextBoxColumn19.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn19.HeaderText = "Objective"
+        Me.DataGridViewTextBoxColumn19.DataPropertyName = "ObjectiveNumber"
+        Me.DataGridViewTextBoxColumn19.FillWeight = 20
+        Me.DataGridViewTextBoxColumn19.HeaderText = "No."
         Me.DataGridViewTextBoxColumn19.Name = "DataGridViewTextBoxColumn19"
         Me.DataGridViewTextBoxColumn19.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn20
+        '
+        Me.DataGridViewTextBoxColumn20.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn20.HeaderText = "Objective"
+        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
+        Me.DataGridViewTextBoxColumn20.ReadOnly = True
         '
         'btnGoToStudentBehaviorsFromObjectives
         '
@@ -1710,7 +1706,7 @@ Partial Class StudentDemographic
         '
         'dgvStudentBehaviorOnInterventions
         '
-        Me.dgvStudentBehaviorOnInterventions.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn20, Me.DataGridViewTextBoxColumn21})
+        Me.dgvStudentBehaviorOnInterventions.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn21, Me.DataGridViewTextBoxColumn22})
         Me.dgvStudentBehaviorOnInterventions.AllowUserToAddRows = False
         Me.dgvStudentBehaviorOnInterventions.AllowUserToDeleteRows = False
         Me.dgvStudentBehaviorOnInterventions.AutoGenerateColumns = False
@@ -1724,20 +1720,20 @@ Partial Class StudentDemographic
         Me.dgvStudentBehaviorOnInterventions.Size = New System.Drawing.Size(1000, 150)
         Me.dgvStudentBehaviorOnInterventions.TabIndex = 1
         '
-        'DataGridViewTextBoxColumn20
-        '
-        Me.DataGridViewTextBoxColumn20.DataPropertyName = "BehaviorNumber"
-        Me.DataGridViewTextBoxColumn20.FillWeight = 20
-        Me.DataGridViewTextBoxColumn20.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn20.Name = "DataGridViewTextBoxColumn20"
-        Me.DataGridViewTextBoxColumn20.ReadOnly = True
-        '
         'DataGridViewTextBoxColumn21
         '
-        Me.DataGridViewTextBoxColumn21.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn21.HeaderText = "Behavior"
+        Me.DataGridViewTextBoxColumn21.DataPropertyName = "BehaviorNumber"
+        Me.DataGridViewTextBoxColumn21.FillWeight = 20
+        Me.DataGridViewTextBoxColumn21.HeaderText = "No."
         Me.DataGridViewTextBoxColumn21.Name = "DataGridViewTextBoxColumn21"
         Me.DataGridViewTextBoxColumn21.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn22
+        '
+        Me.DataGridViewTextBoxColumn22.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn22.HeaderText = "Behavior"
+        Me.DataGridViewTextBoxColumn22.Name = "DataGridViewTextBoxColumn22"
+        Me.DataGridViewTextBoxColumn22.ReadOnly = True
         '
         'Label28
         '
@@ -1749,7 +1745,7 @@ Partial Class StudentDemographic
         '
         'stdInterventionDataGridView
         '
-        Me.stdInterventionDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn22, Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24})
+        Me.stdInterventionDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn23, Me.DataGridViewTextBoxColumn24, Me.DataGridViewTextBoxColumn25})
         Me.stdInterventionDataGridView.AllowUserToAddRows = False
         Me.stdInterventionDataGridView.AllowUserToDeleteRows = False
         Me.stdInterventionDataGridView.AutoGenerateColumns = False
@@ -1763,28 +1759,28 @@ Partial Class StudentDemographic
         Me.stdInterventionDataGridView.Size = New System.Drawing.Size(450, 370)
         Me.stdInterventionDataGridView.TabIndex = 3
         '
-        'DataGridViewTextBoxColumn22
-        '
-        Me.DataGridViewTextBoxColumn22.DataPropertyName = "InterventionNumber"
-        Me.DataGridViewTextBoxColumn22.FillWeight = 20
-        Me.DataGridViewTextBoxColumn22.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn22.Name = "DataGridViewTextBoxColumn22"
-        Me.DataGridViewTextBoxColumn22.ReadOnly = True
-        '
         'DataGridViewTextBoxColumn23
         '
-        Me.DataGridViewTextBoxColumn23.DataPropertyName = "Custom"
+        Me.DataGridViewTextBoxColumn23.DataPropertyName = "InterventionNumber"
         Me.DataGridViewTextBoxColumn23.FillWeight = 20
-        Me.DataGridViewTextBoxColumn23.HeaderText = "C"
+        Me.DataGridViewTextBoxColumn23.HeaderText = "No."
         Me.DataGridViewTextBoxColumn23.Name = "DataGridViewTextBoxColumn23"
         Me.DataGridViewTextBoxColumn23.ReadOnly = True
         '
         'DataGridViewTextBoxColumn24
         '
-        Me.DataGridViewTextBoxColumn24.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn24.HeaderText = "Intervention"
+        Me.DataGridViewTextBoxColumn24.DataPropertyName = "Custom"
+        Me.DataGridViewTextBoxColumn24.FillWeight = 20
+        Me.DataGridViewTextBoxColumn24.HeaderText = "C"
         Me.DataGridViewTextBoxColumn24.Name = "DataGridViewTextBoxColumn24"
         Me.DataGridViewTextBoxColumn24.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn25
+        '
+        Me.DataGridViewTextBoxColumn25.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn25.HeaderText = "Intervention"
+        Me.DataGridViewTextBoxColumn25.Name = "DataGridViewTextBoxColumn25"
+        Me.DataGridViewTextBoxColumn25.ReadOnly = True
         '
         'btnAddIntervention
         '
@@ -1814,7 +1810,7 @@ Partial Class StudentDemographic
         '
         'StudentInterventionDataGridView1
         '
-        Me.StudentInterventionDataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn25, Me.DataGridViewTextBoxColumn26, Me.InterventionDateDataGridViewTextBoxColumn})
+        Me.StudentInterventionDataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn26, Me.DataGridViewTextBoxColumn29, Me.InterventionDateDataGridViewTextBoxColumn})
         Me.StudentInterventionDataGridView1.AllowUserToAddRows = False
         Me.StudentInterventionDataGridView1.AllowUserToDeleteRows = False
         Me.StudentInterventionDataGridView1.AutoGenerateColumns = False
@@ -1828,20 +1824,20 @@ Partial Class StudentDemographic
         Me.StudentInterventionDataGridView1.Size = New System.Drawing.Size(450, 370)
         Me.StudentInterventionDataGridView1.TabIndex = 7
         '
-        'DataGridViewTextBoxColumn25
-        '
-        Me.DataGridViewTextBoxColumn25.DataPropertyName = "InterventionNumber"
-        Me.DataGridViewTextBoxColumn25.FillWeight = 20
-        Me.DataGridViewTextBoxColumn25.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn25.Name = "DataGridViewTextBoxColumn25"
-        Me.DataGridViewTextBoxColumn25.ReadOnly = True
-        '
         'DataGridViewTextBoxColumn26
         '
-        Me.DataGridViewTextBoxColumn26.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn26.HeaderText = "Intervention"
+        Me.DataGridViewTextBoxColumn26.DataPropertyName = "InterventionNumber"
+        Me.DataGridViewTextBoxColumn26.FillWeight = 20
+        Me.DataGridViewTextBoxColumn26.HeaderText = "No."
         Me.DataGridViewTextBoxColumn26.Name = "DataGridViewTextBoxColumn26"
         Me.DataGridViewTextBoxColumn26.ReadOnly = True
+        '
+        'DataGridViewTextBoxColumn29
+        '
+        Me.DataGridViewTextBoxColumn29.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn29.HeaderText = "Intervention"
+        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
+        Me.DataGridViewTextBoxColumn29.ReadOnly = True
         '
         'InterventionDateDataGridViewTextBoxColumn
         '
@@ -1955,7 +1951,7 @@ Partial Class StudentDemographic
         '
         'dgvStudentBehaviorOnStudentHistory
         '
-        Me.dgvStudentBehaviorOnStudentHistory.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn27, Me.DataGridViewTextBoxColumn28})
+        Me.dgvStudentBehaviorOnStudentHistory.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn30, Me.DataGridViewTextBoxColumn31})
         Me.dgvStudentBehaviorOnStudentHistory.AllowUserToAddRows = False
         Me.dgvStudentBehaviorOnStudentHistory.AllowUserToDeleteRows = False
         Me.dgvStudentBehaviorOnStudentHistory.AutoGenerateColumns = False
@@ -1969,30 +1965,20 @@ Partial Class StudentDemographic
         Me.dgvStudentBehaviorOnStudentHistory.Size = New System.Drawing.Size(480, 150)
         Me.dgvStudentBehaviorOnStudentHistory.TabIndex = 0
         '
-        'DataGridViewTextBoxColumn27
+        'DataGridViewTextBoxColumn30
         '
-        Me.DataGridViewTextBoxColumn27.DataPropertyName = "BehaviorNumber"
-        Me.DataGridViewTextBoxColumn27.DataPropertyName = "GoalNumber"
-        Me.DataGridViewTextBoxColumn27.FillWeight = 20
-        Me.DataGridViewTextBoxColumn27.FillWeight = 20
-        Me.DataGridViewTextBoxColumn27.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn27.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
-        Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
-        Me.DataGridViewTextBoxColumn27.ReadOnly = True
-        Me.DataGridViewTextBoxColumn27.ReadOnly = True
+        Me.DataGridViewTextBoxColumn30.DataPropertyName = "BehaviorNumber"
+        Me.DataGridViewTextBoxColumn30.FillWeight = 20
+        Me.DataGridViewTextBoxColumn30.HeaderText = "No."
+        Me.DataGridViewTextBoxColumn30.Name = "DataGridViewTextBoxColumn30"
+        Me.DataGridViewTextBoxColumn30.ReadOnly = True
         '
-        'DataGridViewTextBoxColumn28
+        'DataGridViewTextBoxColumn31
         '
-        Me.DataGridViewTextBoxColumn28.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn28.DataPropertyName = "Custom"
-        Me.DataGridViewTextBoxColumn28.FillWeight = 20
-        Me.DataGridViewTextBoxColumn28.HeaderText = "Behavior"
-        Me.DataGridViewTextBoxColumn28.HeaderText = "C"
-        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
-        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
-        Me.DataGridViewTextBoxColumn28.ReadOnly = True
-        Me.DataGridViewTextBoxColumn28.ReadOnly = True
+        Me.DataGridViewTextBoxColumn31.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn31.HeaderText = "Behavior"
+        Me.DataGridViewTextBoxColumn31.Name = "DataGridViewTextBoxColumn31"
+        Me.DataGridViewTextBoxColumn31.ReadOnly = True
         '
         'gbParentConcern
         '
@@ -2110,7 +2096,7 @@ Partial Class StudentDemographic
         '
         'dgvStudentInterventionOnStudentHistory
         '
-        Me.dgvStudentInterventionOnStudentHistory.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn29, Me.DataGridViewTextBoxColumn30, Me.InterventionDecisionDataGridViewTextBoxColumn})
+        Me.dgvStudentInterventionOnStudentHistory.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn32, Me.DataGridViewTextBoxColumn33, Me.InterventionDecisionDataGridViewTextBoxColumn})
         Me.dgvStudentInterventionOnStudentHistory.AllowUserToAddRows = False
         Me.dgvStudentInterventionOnStudentHistory.AllowUserToDeleteRows = False
         Me.dgvStudentInterventionOnStudentHistory.AutoGenerateColumns = False
@@ -2124,20 +2110,20 @@ Partial Class StudentDemographic
         Me.dgvStudentInterventionOnStudentHistory.Size = New System.Drawing.Size(480, 300)
         Me.dgvStudentInterventionOnStudentHistory.TabIndex = 10
         '
-        'DataGridViewTextBoxColumn29
+        'DataGridViewTextBoxColumn32
         '
-        Me.DataGridViewTextBoxColumn29.DataPropertyName = "InterventionNumber"
-        Me.DataGridViewTextBoxColumn29.FillWeight = 20
-        Me.DataGridViewTextBoxColumn29.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn29.Name = "DataGridViewTextBoxColumn29"
-        Me.DataGridViewTextBoxColumn29.ReadOnly = True
+        Me.DataGridViewTextBoxColumn32.DataPropertyName = "InterventionNumber"
+        Me.DataGridViewTextBoxColumn32.FillWeight = 20
+        Me.DataGridViewTextBoxColumn32.HeaderText = "No."
+        Me.DataGridViewTextBoxColumn32.Name = "DataGridViewTextBoxColumn32"
+        Me.DataGridViewTextBoxColumn32.ReadOnly = True
         '
-        'DataGridViewTextBoxColumn30
+        'DataGridViewTextBoxColumn33
         '
-        Me.DataGridViewTextBoxColumn30.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn30.HeaderText = "Intervention"
-        Me.DataGridViewTextBoxColumn30.Name = "DataGridViewTextBoxColumn30"
-        Me.DataGridViewTextBoxColumn30.ReadOnly = True
+        Me.DataGridViewTextBoxColumn33.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn33.HeaderText = "Intervention"
+        Me.DataGridViewTextBoxColumn33.Name = "DataGridViewTextBoxColumn33"
+        Me.DataGridViewTextBoxColumn33.ReadOnly = True
         '
         'InterventionDecisionDataGridViewTextBoxColumn
         '
@@ -2245,7 +2231,7 @@ Partial Class StudentDemographic
         '
         'dgvStudentBehaviorOnAssessment
         '
-        Me.dgvStudentBehaviorOnAssessment.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn31, Me.DataGridViewTextBoxColumn32})
+        Me.dgvStudentBehaviorOnAssessment.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn34, Me.DataGridViewTextBoxColumn35})
         Me.dgvStudentBehaviorOnAssessment.AllowUserToAddRows = False
         Me.dgvStudentBehaviorOnAssessment.AllowUserToDeleteRows = False
         Me.dgvStudentBehaviorOnAssessment.AutoGenerateColumns = False
@@ -2259,20 +2245,20 @@ Partial Class StudentDemographic
         Me.dgvStudentBehaviorOnAssessment.Size = New System.Drawing.Size(480, 150)
         Me.dgvStudentBehaviorOnAssessment.TabIndex = 0
         '
-        'DataGridViewTextBoxColumn31
+        'DataGridViewTextBoxColumn34
         '
-        Me.DataGridViewTextBoxColumn31.DataPropertyName = "BehaviorNumber"
-        Me.DataGridViewTextBoxColumn31.FillWeight = 20
-        Me.DataGridViewTextBoxColumn31.HeaderText = "No."
-        Me.DataGridViewTextBoxColumn31.Name = "DataGridViewTextBoxColumn31"
-        Me.DataGridViewTextBoxColumn31.ReadOnly = True
+        Me.DataGridViewTextBoxColumn34.DataPropertyName = "BehaviorNumber"
+        Me.DataGridViewTextBoxColumn34.FillWeight = 20
+        Me.DataGridViewTextBoxColumn34.HeaderText = "No."
+        Me.DataGridViewTextBoxColumn34.Name = "DataGridViewTextBoxColumn34"
+        Me.DataGridViewTextBoxColumn34.ReadOnly = True
         '
-        'DataGridViewTextBoxColumn32
+        'DataGridViewTextBoxColumn35
         '
-        Me.DataGridViewTextBoxColumn32.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn32.HeaderText = "Behavior"
-        Me.DataGridViewTextBoxColumn32.Name = "DataGridViewTextBoxColumn32"
-        Me.DataGridViewTextBoxColumn32.ReadOnly = True
+        Me.DataGridViewTextBoxColumn35.DataPropertyName = "Description"
+        Me.DataGridViewTextBoxColumn35.HeaderText = "Behavior"
+        Me.DataGridViewTextBoxColumn35.Name = "DataGridViewTextBoxColumn35"
+        Me.DataGridViewTextBoxColumn35.ReadOnly = True
         '
         'Label38
         '
@@ -2793,38 +2779,25 @@ Partial Class StudentDemographic
         '
         'DataGridViewTextBoxColumn27
         '
-        Me.DataGridViewTextBoxColumn27.DataPropertyName = "BehaviorNumber"
         Me.DataGridViewTextBoxColumn27.DataPropertyName = "GoalNumber"
         Me.DataGridViewTextBoxColumn27.FillWeight = 20
-        Me.DataGridViewTextBoxColumn27.FillWeight = 20
-        Me.DataGridViewTextBoxColumn27.HeaderText = "No."
         Me.DataGridViewTextBoxColumn27.HeaderText = "No."
         Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
-        Me.DataGridViewTextBoxColumn27.Name = "DataGridViewTextBoxColumn27"
-        Me.DataGridViewTextBoxColumn27.ReadOnly = True
         Me.DataGridViewTextBoxColumn27.ReadOnly = True
         '
         'DataGridViewTextBoxColumn28
         '
-        Me.DataGridViewTextBoxColumn28.DataPropertyName = "Description"
         Me.DataGridViewTextBoxColumn28.DataPropertyName = "Custom"
         Me.DataGridViewTextBoxColumn28.FillWeight = 20
-        Me.DataGridViewTextBoxColumn28.HeaderText = "Behavior"
         Me.DataGridViewTextBoxColumn28.HeaderText = "C"
         Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
-        Me.DataGridViewTextBoxColumn28.Name = "DataGridViewTextBoxColumn28"
-        Me.DataGridViewTextBoxColumn28.ReadOnly = True
         Me.DataGridViewTextBoxColumn28.ReadOnly = True
         '
         'DataGridViewTextBoxColumn3
         '
         Me.DataGridViewTextBoxColumn3.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn3.DataPropertyName = "Description"
-        Me.DataGridViewTextBoxColumn3.HeaderText = "Behavior"
         Me.DataGridViewTextBoxColumn3.HeaderText = "Goal"
         Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
-        Me.DataGridViewTextBoxColumn3.Name = "DataGridViewTextBoxColumn3"
-        Me.DataGridViewTextBoxColumn3.ReadOnly = True
         Me.DataGridViewTextBoxColumn3.ReadOnly = True
         '
         'Label54

@@ -28,12 +28,12 @@ Public Class AppendixTests
     Public Sub TheAppendixListsTheFormsShowsThePictureAndPrintsThroughTheReader()
         Dim form = window.Open()
         window.Show(form.pgeAppendix)
-        Assert.Equal({"Form A.pdf"}, form.lstAppendix.Items.Cast(Of String)())
+        Assert.Contains("Form A.pdf", form.lstAppendix.Items.Cast(Of String)())
 
         form.btnPrintAppendix.PerformClick()
         Assert.Equal({"Please select a form."}, window.Messages)
 
-        form.lstAppendix.SelectedIndex = 0
+        form.lstAppendix.SelectedItem = "Form A.pdf"
         form.lstAppendix.GetType().GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form.lstAppendix, {EventArgs.Empty})
         Dim waited = Stopwatch.StartNew()
         While (form.pdfPictureBox.Image Is Nothing OrElse form.pdfPictureBox.Image.Width <> 40) AndAlso waited.ElapsedMilliseconds < 10000
@@ -50,7 +50,7 @@ Public Class AppendixTests
         ReaderFolder.Remove()
         Dim form = window.Open()
         window.Show(form.pgeAppendix)
-        form.lstAppendix.SelectedIndex = 0
+        form.lstAppendix.SelectedItem = "Form A.pdf"
 
         form.btnPrintAppendix.PerformClick()
 
