@@ -78,10 +78,15 @@ Namespace BIM_DataDataSetTableAdapters
         Private Function SourceCommand(ByVal sql As String, ByVal currentColumns() As String, ByVal originalColumns() As String) As OleDbCommand
             Dim command As New OleDbCommand(sql, Me.Connection)
             For Each column As String In currentColumns
-                command.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter() With {.SourceColumn = column})
+                Dim parameter As Common.DbParameter = command.CreateParameter()
+                parameter.SourceColumn = column
+                command.Parameters.Add(parameter)
             Next
             For Each column As String In originalColumns
-                command.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter() With {.SourceColumn = column, .SourceVersion = DataRowVersion.Original})
+                Dim parameter As Common.DbParameter = command.CreateParameter()
+                parameter.SourceColumn = column
+                parameter.SourceVersion = DataRowVersion.Original
+                command.Parameters.Add(parameter)
             Next
             Return command
         End Function
