@@ -1,8 +1,10 @@
 ''' <summary>
-''' A BindingSource over the child rows, by a relation, of another BindingSource's current row,
+''' A BindingSource over the child rows, by a relation, of another BindingSource's current row:
 ''' for the relations that hang below a relation (a student behavior's goals, objectives and
-''' interventions). Mono's BindingSource loses such a second-level DataMember, or fails while its
-''' parent moves; this one follows the parent's current row itself.
+''' interventions), which Mono's BindingSource loses, or fails on while its parent moves, and for
+''' those below a table that was empty when it was bound (a behavior's goals, objectives and
+''' interventions), whose rows Mono's BindingSource then shows without their columns. This one
+''' follows the parent's current row itself.
 ''' </summary>
 Public Class RelationBindingSource
     Inherits BindingSource

@@ -145,9 +145,9 @@ Partial Class StudentDemographic
         Me.StudentBehaviorStudentObjectiveBindingSource = New DEMO.RelationBindingSource(Me.components)
         Me.StudentBehaviorStudentInterventionBindingSource = New DEMO.RelationBindingSource(Me.components)
         Me.BehaviorBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.BehaviorGoalBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.BehaviorObjectiveBindingSource = New System.Windows.Forms.BindingSource(Me.components)
-        Me.BehaviorInterventionBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.BehaviorGoalBindingSource = New DEMO.RelationBindingSource(Me.components)
+        Me.BehaviorObjectiveBindingSource = New DEMO.RelationBindingSource(Me.components)
+        Me.BehaviorInterventionBindingSource = New DEMO.RelationBindingSource(Me.components)
         Me.GoalBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ObjectiveBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.InterventionBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -521,18 +521,15 @@ Partial Class StudentDemographic
         '
         'BehaviorGoalBindingSource
         '
-        Me.BehaviorGoalBindingSource.DataSource = Me.BehaviorBindingSource
-        Me.BehaviorGoalBindingSource.DataMember = "BehaviorGoal"
+        CType(Me.BehaviorGoalBindingSource, DEMO.RelationBindingSource).Follow(Me.BehaviorBindingSource, Me.BIM_DataDataSet.Relations("BehaviorGoal"))
         '
         'BehaviorObjectiveBindingSource
         '
-        Me.BehaviorObjectiveBindingSource.DataSource = Me.BehaviorBindingSource
-        Me.BehaviorObjectiveBindingSource.DataMember = "BehaviorObjective"
+        CType(Me.BehaviorObjectiveBindingSource, DEMO.RelationBindingSource).Follow(Me.BehaviorBindingSource, Me.BIM_DataDataSet.Relations("BehaviorObjective"))
         '
         'BehaviorInterventionBindingSource
         '
-        Me.BehaviorInterventionBindingSource.DataSource = Me.BehaviorBindingSource
-        Me.BehaviorInterventionBindingSource.DataMember = "BehaviorIntervention"
+        CType(Me.BehaviorInterventionBindingSource, DEMO.RelationBindingSource).Follow(Me.BehaviorBindingSource, Me.BIM_DataDataSet.Relations("BehaviorIntervention"))
         '
         'GoalBindingSource
         '

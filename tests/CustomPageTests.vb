@@ -61,6 +61,23 @@ Public Class CustomPageTests
         Assert.Equal({"1|C|Behavior 7", "7||Behavior 7"}, StoredBehaviors())
     End Sub
 
+    <Fact>
+    Public Sub OnAnEmptyCatalogueTheGridsShowTheItemsAddedToANewBehavior()
+        DataFolder.Fresh()
+        Seed.Student("Adams")
+        Dim form = OpenCustomPage()
+        form.txtCustomBehaviorDescription.Text = "Hits peers"
+        form.btnAddCustomBehavior.PerformClick()
+        For Each kind As String In {"Goal", "Objective", "Intervention"}
+            form.tabCustom.SelectedTab = window.Find(Of Windows.Forms.TabPage)("pgeCustom" & kind & "s")
+            window.Find(Of Windows.Forms.RichTextBox)("txtCustom" & kind & "Description").Text = kind & " of hits"
+            window.Find(Of Windows.Forms.Button)("btnAddCustom" & kind).PerformClick()
+            Dim grid = window.Find(Of Windows.Forms.DataGridView)(kind & "DataGridView")
+            Assert.Equal({"1", "C", kind & " of hits"}, From cell In grid.Rows(0).Cells.Cast(Of Windows.Forms.DataGridViewCell)() Select CStr(cell.FormattedValue))
+        Next
+        Assert.Empty(window.Messages)
+    End Sub
+
     ''' <summary>Adds two custom items to the standard behavior, edits the first, and refuses to edit a standard one.</summary>
     Private Sub CustomItemsOfTheBehavior(ByVal kind As String, ByVal adapter As CatalogTableAdapter, ByVal items As Func(Of StudentDemographic, Windows.Forms.BindingSource), ByVal refusal As String)
         adapter.Insert(standardID, 3, Nothing, "Standard")
