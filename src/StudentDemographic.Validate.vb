@@ -12,4 +12,21 @@ Partial Public Class StudentDemographic
         End If
         Return True
     End Function
+
+    ''' <summary>
+    ''' Writes the age boxes into the student with a written date. The date handlers set them in
+    ''' code, which .NET's EndEdit writes and Mono's does not.
+    ''' </summary>
+    Private Sub DateWritten(ByVal sender As Object, ByVal e As BindingCompleteEventArgs)
+        If e.BindingCompleteContext = BindingCompleteContext.DataSourceUpdate Then
+            For Each box As TextBox In {txtAgeYears, txtAgeMonths, txtAgeDays}
+                box.DataBindings(0).WriteValue()
+            Next
+        End If
+    End Sub
+
+    ''' <summary>An empty age box is no age, as .NET parses it; Mono fails, and refuses to close the window.</summary>
+    Private Sub EmptyAgeIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
+        If CStr(e.Value) = "" Then e.Value = DBNull.Value
+    End Sub
 End Class

@@ -1090,6 +1090,7 @@ Partial Class StudentDemographic
         'dtBirthdate
         '
         Me.dtBirthdate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.StudentBindingSource, "DateOfBirth", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today) With {.FormattingEnabled = True})
+        AddHandler Me.dtBirthdate.DataBindings(0).BindingComplete, AddressOf Me.DateWritten
         Me.dtBirthdate.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.dtBirthdate.Location = New System.Drawing.Point(590, 20)
         Me.dtBirthdate.Name = "dtBirthdate"
@@ -1123,6 +1124,7 @@ Partial Class StudentDemographic
         'dtObservationDate
         '
         Me.dtObservationDate.DataBindings.Add(New System.Windows.Forms.Binding("Value", Me.StudentBindingSource, "ObservationDate", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, Date.Today) With {.FormattingEnabled = True})
+        AddHandler Me.dtObservationDate.DataBindings(0).BindingComplete, AddressOf Me.DateWritten
         Me.dtObservationDate.Format = System.Windows.Forms.DateTimePickerFormat.Short
         Me.dtObservationDate.Location = New System.Drawing.Point(110, 25)
         Me.dtObservationDate.Name = "dtObservationDate"
@@ -1140,6 +1142,7 @@ Partial Class StudentDemographic
         'txtAgeYears
         '
         Me.txtAgeYears.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StudentBindingSource, "AgeAtObservationYears", True) With {.FormattingEnabled = True})
+        AddHandler Me.txtAgeYears.DataBindings(0).Parse, AddressOf Me.EmptyAgeIsNull
         Me.txtAgeYears.Location = New System.Drawing.Point(110, 65)
         Me.txtAgeYears.Name = "txtAgeYears"
         Me.txtAgeYears.Size = New System.Drawing.Size(40, 20)
@@ -1156,6 +1159,7 @@ Partial Class StudentDemographic
         'txtAgeMonths
         '
         Me.txtAgeMonths.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StudentBindingSource, "AgeAtObservationMonths", True) With {.FormattingEnabled = True})
+        AddHandler Me.txtAgeMonths.DataBindings(0).Parse, AddressOf Me.EmptyAgeIsNull
         Me.txtAgeMonths.Location = New System.Drawing.Point(205, 65)
         Me.txtAgeMonths.Name = "txtAgeMonths"
         Me.txtAgeMonths.Size = New System.Drawing.Size(30, 20)
@@ -1172,6 +1176,7 @@ Partial Class StudentDemographic
         'txtAgeDays
         '
         Me.txtAgeDays.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.StudentBindingSource, "AgeAtObservationDays", True) With {.FormattingEnabled = True})
+        AddHandler Me.txtAgeDays.DataBindings(0).Parse, AddressOf Me.EmptyAgeIsNull
         Me.txtAgeDays.Location = New System.Drawing.Point(275, 65)
         Me.txtAgeDays.Name = "txtAgeDays"
         Me.txtAgeDays.Size = New System.Drawing.Size(30, 20)

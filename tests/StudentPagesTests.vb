@@ -124,12 +124,19 @@ Public Class StudentPagesTests
         Seed.Student("Adams")
         Dim form = window.Open()
 
+        window.Focus(form.dtObservationDate)
         form.dtObservationDate.Value = #6/10/2024#
+        window.Focus(form.dtBirthdate)
         form.dtBirthdate.Value = #3/15/2010#
 
         Assert.Equal({"14", "2", "26"}, {form.txtAgeYears.Text, form.txtAgeMonths.Text, form.txtAgeDays.Text})
+        window.Focus(form.dtObservationDate)
         form.dtObservationDate.Value = #3/15/2025#
         Assert.Equal({"15", "0", "0"}, {form.txtAgeYears.Text, form.txtAgeMonths.Text, form.txtAgeDays.Text})
+
+        form.StudentBindingNavigatorSaveItem.PerformClick()
+        Dim row = Seed.Only(Of BIM_DataDataSet.StudentRow)(Stored())
+        Assert.Equal({15S, 0S, 0S}, {row.AgeAtObservationYears, row.AgeAtObservationMonths, row.AgeAtObservationDays})
     End Sub
 
     <Fact>
@@ -157,14 +164,19 @@ Public Class StudentPagesTests
     End Sub
 
     <Fact>
-    Public Sub ClosingTheWindowSavesPendingEdits()
-        Seed.Student("Adams")
+    Public Sub TheUsersCloseOfTheWindowEndsItAndSavesPendingEdits()
         Dim form = window.Open()
-        window.Type(form.StudentFirstNameTextBox, "Zoe")
-        form.StudentLastNameTextBox.Focus()
+        window.Type(form.StudentFirstNameTextBox, "Anna")
+        window.Type(form.StudentLastNameTextBox, "Smith")
+        form.StudentBindingNavigatorSaveItem.PerformClick()
+        window.Type(form.NotesTextBox, "Shy")
 
-        form.Close()
+        ' The window manager's close reaches the window as WM_CLOSE, as Mono's X11 driver delivers it.
+        Dim close = Message.Create(form.Handle, &H10, IntPtr.Zero, IntPtr.Zero)
+        form.GetType().GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {close})
 
-        Assert.Equal("Zoe", Seed.Only(Of BIM_DataDataSet.StudentRow)(Stored()).StudentFirstName)
+        Assert.True(form.IsDisposed)
+        Assert.Equal("Shy", Seed.Only(Of BIM_DataDataSet.StudentRow)(Stored()).Notes)
+        Assert.Equal(1, window.Messages.Count)
     End Sub
 End Class
