@@ -1,15 +1,22 @@
 Partial Public Class StudentDemographic
 
+    ''' <summary>The control the user was in when the window was last idle.</summary>
+    Private editedControl As Control
+
     ''' <summary>
-    ''' Validates the focused control, as ContainerControl.Validate does on .NET, so that what was
-    ''' typed into it reaches its row before a save. Mono's ContainerControl.Validate does nothing.
+    ''' Validates the focused control, and in a Leave handler the one just left, as
+    ''' ContainerControl.Validate does on .NET, so that what was typed into it reaches its row
+    ''' before a save. Mono's ContainerControl.Validate does nothing, and validates a control that
+    ''' was left only after the Leave handlers.
     ''' </summary>
     Public Shadows Function Validate() As Boolean
-        If Me.ActiveControl IsNot Nothing Then
-            For Each binding As Binding In Me.ActiveControl.DataBindings
-                binding.WriteValue()
-            Next
-        End If
+        For Each control As Control In New Control() {Me.ActiveControl, editedControl}.Distinct()
+            If control IsNot Nothing Then
+                For Each binding As Binding In control.DataBindings
+                    binding.WriteValue()
+                Next
+            End If
+        Next
         Return True
     End Function
 
@@ -28,5 +35,33 @@ Partial Public Class StudentDemographic
     ''' <summary>An empty age box is no age, as .NET parses it; Mono fails, and refuses to close the window.</summary>
     Private Sub EmptyAgeIsNull(ByVal sender As Object, ByVal e As ConvertEventArgs)
         If CStr(e.Value) = "" Then e.Value = DBNull.Value
+    End Sub
+
+    ''' <summary>
+    ''' Mono moves the focus on a mouse press before the pressed control takes the mouse; where a
+    ''' Leave or Enter handler calls DoEvents, the release is handled first, the control keeps the
+    ''' mouse, and the next click elsewhere goes to it. Whenever the window is idle with no button
+    ''' down, no control keeps the mouse; and the control the user is in is kept for Validate.
+    ''' </summary>
+    Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+        MyBase.OnHandleCreated(e)
+        AddHandler Application.Idle, AddressOf ReleaseMouse
+    End Sub
+
+    Protected Overrides Sub OnHandleDestroyed(ByVal e As EventArgs)
+        RemoveHandler Application.Idle, AddressOf ReleaseMouse
+        MyBase.OnHandleDestroyed(e)
+    End Sub
+
+    Private Sub ReleaseMouse(ByVal sender As Object, ByVal e As EventArgs)
+        editedControl = Me.ActiveControl
+        If Control.MouseButtons = MouseButtons.None Then ReleaseMouse(Me)
+    End Sub
+
+    Private Sub ReleaseMouse(ByVal parent As Control)
+        For Each child As Control In parent.Controls
+            If child.Capture Then child.Capture = False
+            ReleaseMouse(child)
+        Next
     End Sub
 End Class

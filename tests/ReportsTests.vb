@@ -86,6 +86,17 @@ Public Class ReportsTests
     End Sub
 
     <Fact>
+    Public Sub ClicksIntoTheAssessmentPanelsFieldsMoveTheFocusAtOnce()
+        Dim form = OpenReports()
+        form.cmbReport.SelectedIndex = 3
+        window.ClickAndType(form.txtAssessor, "Mr Roe")
+        window.ClickAndType(form.txtEducationalImpact, "Misses lessons")
+        window.ClickAndType(form.txtEvaluationResults, "Pending")
+
+        Assert.Equal({"Mr Roe", "Misses lessons", "Pending"}, {form.txtAssessor.Text, form.txtEducationalImpact.Text, form.txtEvaluationResults.Text})
+    End Sub
+
+    <Fact>
     Public Sub TheAssessmentPanelTurnsTheStoredSumIntoChecksAndBack()
         Dim links As New StudentBehaviorTableAdapter()
         Dim data As New BIM_DataDataSet()

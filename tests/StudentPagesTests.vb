@@ -57,6 +57,17 @@ Public Class StudentPagesTests
     End Sub
 
     <Fact>
+    Public Sub AClickOnAnotherTabRightAfterTypingLeavesThePageAndSavesWhatWasTyped()
+        Dim form = window.Open()
+        window.ClickAndType(form.StudentLastNameTextBox, "Smith")
+
+        window.ClickAndType(form.tabBIM, "", form.tabBIM.GetTabRect(1))
+
+        Assert.Same(form.pgeStudentBehaviors, form.tabBIM.SelectedTab)
+        Assert.Equal("Smith", Seed.Only(Of BIM_DataDataSet.StudentRow)(Stored()).StudentLastName)
+    End Sub
+
+    <Fact>
     Public Sub TheNavigatorBrowsesTheStudents()
         Seed.Student("Adams")
         Seed.Student("Brown")

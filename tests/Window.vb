@@ -59,6 +59,26 @@ Public Class Window
         box.Text = text
     End Sub
 
+    ''' <summary>
+    ''' Clicks the middle of a control, or of an area of it, and types, as a user does: real input
+    ''' through the X server (xdotool).
+    ''' </summary>
+    Public Sub ClickAndType(ByVal control As Control, ByVal text As String, Optional ByVal area As Drawing.Rectangle = Nothing)
+        If area.IsEmpty Then area = control.ClientRectangle
+        Dim middle = control.PointToScreen(New Drawing.Point(area.X + area.Width \ 2, area.Y + area.Height \ 2))
+        Dim command = String.Format("mousemove --sync {0} {1} click 1 sleep 0.3 type --delay 30 ""{2}""", middle.X, middle.Y, text)
+        Using run = Process.Start(New ProcessStartInfo("xdotool", command) With {.UseShellExecute = False})
+            ' As the program's message loop does: the waiting messages, then Idle.
+            Do
+                Application.DoEvents()
+                Application.RaiseIdle(EventArgs.Empty)
+                Threading.Thread.Sleep(10)
+            Loop Until run.HasExited
+        End Using
+        Application.DoEvents()
+        Application.RaiseIdle(EventArgs.Empty)
+    End Sub
+
     Public Sub Pick(ByVal grid As DataGridView, ByVal ParamArray rows() As Integer)
         grid.ClearSelection()
         grid.CurrentCell = grid.Rows(rows(0)).Cells(0)
