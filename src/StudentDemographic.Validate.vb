@@ -38,6 +38,23 @@ Partial Public Class StudentDemographic
     End Sub
 
     ''' <summary>
+    ''' Shows in the Student ID box the number that the database gives a saved student, as .NET does.
+    ''' Mono's CurrencyManager passes a change of an item on to its bindings only while it edits it.
+    ''' </summary>
+    Private Sub StudentChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles StudentBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso e.NewIndex = StudentBindingSource.Position Then txtStudentID.DataBindings(0).ReadValue()
+    End Sub
+
+    ''' <summary>
+    ''' Gives the grids of the student's behaviors a current row when the first behavior is added, as
+    ''' .NET does. Mono's CurrencyManager moves onto an item added to an empty list before its grids
+    ''' hold the row, so they keep none.
+    ''' </summary>
+    Private Sub FirstBehaviorAdded(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles StudentBehaviorBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso StudentBehaviorBindingSource.Count = 1 Then StudentBehaviorBindingSource.ResetBindings(False)
+    End Sub
+
+    ''' <summary>
     ''' Mono moves the focus on a mouse press before the pressed control takes the mouse; where a
     ''' Leave or Enter handler calls DoEvents, the release is handled first, the control keeps the
     ''' mouse, and the next click elsewhere goes to it. Whenever the window is idle with no button

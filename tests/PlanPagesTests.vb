@@ -61,6 +61,29 @@ Public Class PlanPagesTests
     End Sub
 
     <Fact>
+    Public Sub AStudentSavedAfterADroppedAddShowsItsStoredIDAndTakesABehavior()
+        Seed.Link(studentID, behaviorID)
+        Dim form = window.Open()
+        form.BindingNavigatorAddNewItem.PerformClick()
+        form.BindingNavigatorMoveFirstItem.PerformClick()
+        form.BindingNavigatorAddNewItem.PerformClick()
+        window.Type(form.StudentFirstNameTextBox, "Eve")
+        window.Type(form.StudentLastNameTextBox, "Fox")
+
+        form.StudentBindingNavigatorSaveItem.PerformClick()
+
+        Dim eveID As Integer = (From row In Seed.Stored(Of BIM_DataDataSet.StudentDataTable)(AddressOf New StudentTableAdapter().Fill) Select row.StudentID).Last()
+        Assert.Equal(eveID.ToString(), form.txtStudentID.Text)
+        window.Show(form.pgeStudentBehaviors)
+        window.Pick(form.stdBehaviorDataGridView, 0)
+        form.btnAddStudentBehavior.PerformClick()
+
+        Assert.Empty(window.Messages)
+        Assert.Equal({studentID, eveID}, From row In Links() Select row.StudentID)
+        Assert.True(form.StudentBehaviorDataGridView1.Rows(0).Selected)
+    End Sub
+
+    <Fact>
     Public Sub WithNoStudentTheBehaviorsPageSendsBackToStudents()
         Dim form = window.Open()
         form.BindingNavigatorDeleteItem.PerformClick()
