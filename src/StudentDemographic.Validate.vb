@@ -38,11 +38,17 @@ Partial Public Class StudentDemographic
     End Sub
 
     ''' <summary>
-    ''' Shows in the Student ID box the number that the database gives a saved student, as .NET does.
-    ''' Mono's CurrencyManager passes a change of an item on to its bindings only while it edits it.
+    ''' Shows in the Student ID box the number that the database gives a saved student, and empties
+    ''' the boxes when no student is left, as .NET does. Mono's CurrencyManager passes a change of an
+    ''' item on to its bindings only while it edits it, and its bindings leave the last values.
     ''' </summary>
     Private Sub StudentChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles StudentBindingSource.ListChanged
         If e.ListChangedType = System.ComponentModel.ListChangedType.ItemChanged AndAlso e.NewIndex = StudentBindingSource.Position Then txtStudentID.DataBindings(0).ReadValue()
+        If StudentBindingSource.Count = 0 Then
+            For Each binding As Binding In StudentBindingSource.CurrencyManager.Bindings
+                If binding.PropertyName = "Text" Then binding.Control.Text = ""
+            Next
+        End If
     End Sub
 
     ''' <summary>

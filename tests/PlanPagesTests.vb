@@ -84,14 +84,17 @@ Public Class PlanPagesTests
     End Sub
 
     <Fact>
-    Public Sub WithNoStudentTheBehaviorsPageSendsBackToStudents()
+    Public Sub WithNoStudentLeftTheFieldsAreEmptyAndTheBehaviorsButtonSendsBackToStudents()
         Dim form = window.Open()
         form.BindingNavigatorDeleteItem.PerformClick()
+        Assert.Equal({"", ""}, {form.txtStudentID.Text, form.StudentLastNameTextBox.Text})
 
-        window.Show(form.pgeStudentBehaviors)
+        form.btnGoToStudentBehaviors.PerformClick()
 
         Assert.Equal("No Student has been added/selected.  You must select a Student before working with Behaviors.", window.Messages.Last())
         Assert.Same(form.pgeStudents, form.tabBIM.SelectedTab)
+        Assert.True(form.pgeStudents.Visible)
+        Assert.False(form.pgeStudentBehaviors.Visible)
     End Sub
 
     <Fact>
@@ -117,13 +120,16 @@ Public Class PlanPagesTests
     End Sub
 
     <Fact>
-    Public Sub WithNoBehaviorTheGoalsPageSendsBackToBehaviors()
+    Public Sub WithNoBehaviorTheGoalsButtonSendsBackToBehaviors()
         Dim form = window.Open()
+        window.Show(form.pgeStudentBehaviors)
 
-        window.Show(form.pgeStudentGoal)
+        form.btnGoToStudentGoals.PerformClick()
 
         Assert.Equal({"No Student Behavior has been selected.  You must select a Behavior before working with Goals."}, window.Messages)
         Assert.Same(form.pgeStudentBehaviors, form.tabBIM.SelectedTab)
+        Assert.True(form.pgeStudentBehaviors.Visible)
+        Assert.False(form.pgeStudentGoal.Visible)
     End Sub
 
     <Fact>
