@@ -87,4 +87,18 @@ Partial Public Class StudentDemographic
             ReleaseMouse(child)
         Next
     End Sub
+
+    ''' <summary>
+    ''' Ends the program's message loop once the main window is disposed. Mono's DoEvents, which a
+    ''' grid's handler calls while the window is disposed, takes the message that ends the loop and
+    ''' drops it, where .NET posts it again; the program then kept running with no window. The
+    ''' message is posted again through the application's context, no longer naming the window.
+    ''' </summary>
+    Private Sub WindowDisposed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Disposed
+        Dim context As ApplicationContext = My.Application.ApplicationContext
+        If context.MainForm Is Me Then
+            context.MainForm = Nothing
+            context.ExitThread()
+        End If
+    End Sub
 End Class

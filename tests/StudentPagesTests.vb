@@ -176,18 +176,31 @@ Public Class StudentPagesTests
 
     <Fact>
     Public Sub TheUsersCloseOfTheWindowEndsItAndSavesPendingEdits()
+        Seed.Link(Seed.Student("Smith"), Seed.Behavior(1, "C"))
         Dim form = window.Open()
-        window.Type(form.StudentFirstNameTextBox, "Anna")
-        window.Type(form.StudentLastNameTextBox, "Smith")
-        form.StudentBindingNavigatorSaveItem.PerformClick()
         window.Type(form.NotesTextBox, "Shy")
+        ' The program's message loop, on its application's context, as My.Application runs it.
+        Dim application = GetType(StudentDemographic).Assembly.GetType("DEMO.My.MyProject").GetProperty("Application", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static).GetValue(Nothing)
+        Dim context As ApplicationContext = CType(application, Microsoft.VisualBasic.ApplicationServices.WindowsFormsApplicationBase).ApplicationContext
+        context.MainForm = form
+        Dim ended As Boolean = True
+        Using guard As New Timer With {.Interval = 5000}
+            AddHandler guard.Tick, Sub()
+                                       ended = False
+                                       context.MainForm = Nothing
+                                       context.ExitThread()
+                                   End Sub
+            guard.Start()
+            ' The window manager's close reaches the window as WM_CLOSE, as Mono's X11 driver delivers it.
+            Dim close = Message.Create(form.Handle, &H10, IntPtr.Zero, IntPtr.Zero)
+            Dim wndProc = form.GetType().GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            form.BeginInvoke(New Action(Sub() wndProc.Invoke(form, {close})))
+            System.Windows.Forms.Application.Run(context)
+        End Using
 
-        ' The window manager's close reaches the window as WM_CLOSE, as Mono's X11 driver delivers it.
-        Dim close = Message.Create(form.Handle, &H10, IntPtr.Zero, IntPtr.Zero)
-        form.GetType().GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(form, {close})
-
+        Assert.True(ended)
         Assert.True(form.IsDisposed)
         Assert.Equal("Shy", Seed.Only(Of BIM_DataDataSet.StudentRow)(Stored()).Notes)
-        Assert.Equal(1, window.Messages.Count)
+        Assert.Empty(window.Messages)
     End Sub
 End Class
