@@ -94,7 +94,7 @@ Partial Public Class StudentDemographic
             If selectedRow Is Nothing Then
             Else
                 selectedBehaviorID = selectedRow(0)
-                Me.BIM_DataDataSet.AcceptChanges()
+                Me.BIM_DataDataSet.StudentBehavior.AcceptChanges()
                 Me.BehaviorTableAdapter.FillByAvailableForStudent(BIM_DataDataSet.Behavior, CInt(curStudent(0)))
                 Dim currentBehavior As DataRowView
                 ' False adds the fetched rows to those already loaded instead of clearing first.
@@ -144,14 +144,14 @@ Partial Public Class StudentDemographic
                     ' no longer be read.
                     stdID = selectedRow.Item(0)
                     behaviorID = selectedRow.Item(1)
-                    Me.StudentBehaviorBindingSource.RemoveCurrent()
+                    Me.StudentBehaviorBindingSource.Remove(selectedRowView)
                     Me.StudentBehaviorTableAdapter.DeleteQuery(stdID, behaviorID)
                 Next
                 StudentBehaviorDataGridView1.Visible = True
             Else
             End If
             ' The refresh runs even when the delete was declined.
-            Me.BIM_DataDataSet.AcceptChanges()
+            Me.BIM_DataDataSet.StudentBehavior.AcceptChanges()
             Me.BehaviorTableAdapter.FillByAvailableForStudent(BIM_DataDataSet.Behavior, CInt(curstudent(0)))
             Me.StudentBehaviorTableAdapter.ClearBeforeFill = False
             Me.StudentBehaviorTableAdapter.FillByBehaviorDetails(Me.BIM_DataDataSet.StudentBehavior)
@@ -162,6 +162,7 @@ Partial Public Class StudentDemographic
             Me.StudentObjectiveTableAdapter.FillByObjectiveDetails(Me.BIM_DataDataSet.StudentObjective)
             Me.StudentInterventionTableAdapter.FillByInterventionDetails(Me.BIM_DataDataSet.StudentIntervention)
         Catch ex As Exception
+            StudentBehaviorDataGridView1.Visible = True
             MessageBox.Show(ex.Message & Chr(10) & ex.StackTrace)
         End Try
     End Sub

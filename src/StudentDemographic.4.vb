@@ -121,6 +121,7 @@ Partial Public Class StudentDemographic
             ' Loads only the behaviors offered for the current student into the shared Behavior
             ' table.
             BehaviorTableAdapter.FillByAvailableForStudent(BIM_DataDataSet.Behavior, CType(dvStudent.Item(0), Integer?))
+            StudentID = CInt(dvStudent.Item(0))
             StudentBehaviorTableAdapter.ClearBeforeFill = True
             StudentBehaviorTableAdapter.GetByStudentID(StudentID)
         Catch exSyntax As System.Data.RowNotInTableException
@@ -400,7 +401,8 @@ ErrHandler:
             StudentBehaviorBindingSource.EndEdit()
             StudentBehaviorTableAdapter.Update(BIM_DataDataSet.StudentBehavior)
             My.Application.DoEvents()
-            BIM_DataDataSet.AcceptChanges()
+            BIM_DataDataSet.Student.AcceptChanges()
+            BIM_DataDataSet.StudentBehavior.AcceptChanges()
 
             My.Application.DoEvents()
             StudentBindingSource.Position = intStudentPosition

@@ -16,9 +16,9 @@ Partial Public Class StudentDemographic
                 Me.StudentBindingSource.EndEdit()
 
                 Me.StudentTableAdapter.Update(Me.BIM_DataDataSet.Student)
-                ' AcceptChanges works on every table in the dataset. Pending edits in other tables
-                ' are no longer seen as changes, so a later Update on them writes nothing.
-                Me.BIM_DataDataSet.AcceptChanges()
+                ' Only the Student table is accepted, so pending edits in other tables are still
+                ' written by their later Update.
+                Me.BIM_DataDataSet.Student.AcceptChanges()
 
                 ' This lets queued window messages run before the table is reloaded.
                 My.Application.DoEvents()
@@ -71,7 +71,7 @@ Partial Public Class StudentDemographic
                 ' only the last one is located and selected below.
                 behaviorId = dr(0)
 
-                BIM_DataDataSet.AcceptChanges()
+                BIM_DataDataSet.StudentBehavior.AcceptChanges()
 
                 'fill behavior and student behavior dataset filtered by student ID
                 Me.BehaviorTableAdapter.FillByAvailableForStudent(Me.BIM_DataDataSet.Behavior, currentStudent(0))
@@ -463,6 +463,7 @@ Partial Public Class StudentDemographic
         Dim dlgAbout As New AboutBox
         Try
             dlgAbout.ShowDialog(Me)
+            dlgAbout.Dispose()
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -637,7 +638,7 @@ Partial Public Class StudentDemographic
             Me.StudentBehaviorBindingSource.EndEdit()
             Me.StudentBehaviorTableAdapter.Update(BIM_DataDataSet.StudentBehavior)
             My.Application.DoEvents()
-            Me.StudentBehaviorTableAdapter.GetByStudentID(StudentBehaviorBindingSource(0))
+            Me.StudentBehaviorTableAdapter.GetByStudentID(StudentIDTextBox.Text)
             Me.StudentBehaviorBindingSource.Position = currentPos
 
         Catch ex As Exception

@@ -219,8 +219,8 @@ Partial Public Class StudentDemographic
 
     ''' <summary>
     ''' Adds a custom behavior, or updates one whose number and C flag are already in the boxes.
-    ''' Errors jump to the label at the end. Only error number 5 shows a message; any other error
-    ''' leaves the handler with no message.
+    ''' Errors jump to the label at the end. Error number 5 shows its description; any other error
+    ''' shows its number and description.
     ''' </summary>
     Private Sub btnAddCustomBehavior_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAddCustomBehavior.Click
         On Error GoTo ADD_CUSTOMBEHAVIOR_ERR
@@ -292,8 +292,11 @@ Partial Public Class StudentDemographic
         tabCustom.Update()
         Exit Sub
 ADD_CUSTOMBEHAVIOR_ERR:
+        If objOleDbConnection IsNot Nothing Then objOleDbConnection.Close()
         If Err.Number = 5 Then
             MsgBox(Err.Description)
+        Else
+            MsgBox(Err.Number & " " & Err.Description)
         End If
 
     End Sub
@@ -378,16 +381,17 @@ EDIT_CUSTOMBEHAVIOR_ERR:
 
         pos = BehaviorGoalBindingSource.Position
         If (txtCustomGoalNumber.Text <> "") And UCase(txtCustomGoalIndicator.Text) = "C" Then
-            ' is the edited GoalNumber already used by an existing custom goal
+            ' is the edited GoalNumber already used by an existing custom goal of this behavior
             ' if so update the existing goal with GoalNumber
-            sSQL = "Select GoalNumber From Goal where (custom='" + "C" + "') And (GoalNumber=?)"
+            sSQL = "Select GoalNumber From Goal where (custom='" + "C" + "') And (GoalNumber=?) And (BehaviorID=?)"
             objOleDbConnection.ConnectionString = My.MySettings.Default.BIM_DataConnectionString
             objOleDbConnection.Open()
             objOleDbCommand.CommandText = sSQL
             objOleDbCommand.Parameters.AddWithValue("GoalNumber", CShort(txtCustomGoalNumber.Text))
+            objOleDbCommand.Parameters.AddWithValue("BehaviorID", oRow(0))
             objOleDbCommand.Connection = objOleDbConnection
 
-            ' If a custom goal with this number exists, it is changed through UpdateCustomGoal.
+            ' If this behavior has a custom goal with this number, it is changed through UpdateCustomGoal.
             ' Otherwise the goal is inserted under the typed number.
             If objOleDbCommand.ExecuteReader.HasRows Then
                 ' DirectCast to Integer needs column 0 to hold a boxed Integer. It does not
@@ -417,6 +421,7 @@ EDIT_CUSTOMBEHAVIOR_ERR:
         tabCustom.Update()
         Exit Sub
 ADD_CUSTOMGOAL_ERR:
+        If objOleDbConnection IsNot Nothing Then objOleDbConnection.Close()
         If Err.Number = 5 Then
             MsgBox(Err.Description)
         Else
@@ -530,16 +535,17 @@ UPDATE_GOAL_ERR:
 
         pos = BehaviorObjectiveBindingSource.Position
         If (txtCustomObjectiveNumber.Text <> "") And UCase(txtCustomObjectiveIndicator.Text) = "C" Then
-            ' is the edited ObjectiveNumber already used by an existing custom Objective
+            ' is the edited ObjectiveNumber already used by an existing custom Objective of this behavior
             '  If so update the existing objective
-            sSQL = "Select ObjectiveNumber From Objective where (custom='" + "C" + "') And (ObjectiveNumber=?)"
+            sSQL = "Select ObjectiveNumber From Objective where (custom='" + "C" + "') And (ObjectiveNumber=?) And (BehaviorID=?)"
             objOleDbConnection.ConnectionString = My.MySettings.Default.BIM_DataConnectionString
             objOleDbConnection.Open()
             objOleDbCommand.CommandText = sSQL
             objOleDbCommand.Parameters.AddWithValue("ObjectiveNumber", CShort(txtCustomObjectiveNumber.Text))
+            objOleDbCommand.Parameters.AddWithValue("BehaviorID", oRow(0))
             objOleDbCommand.Connection = objOleDbConnection
 
-            ' If a custom objective with this number exists, it is changed through
+            ' If this behavior has a custom objective with this number, it is changed through
             ' UpdateCustomObjective. Otherwise the objective is inserted under the typed number.
             If objOleDbCommand.ExecuteReader.HasRows Then
                 CustomObjectiveTableAdapter.UpdateCustomObjective(txtCustomObjectiveDescription.Text, DirectCast(oRow(0), Integer), CShort(txtCustomObjectiveNumber.Text))
@@ -565,6 +571,7 @@ UPDATE_GOAL_ERR:
         tabCustom.Update()
         Exit Sub
 ADD_CUSTOMOBJECTIVE_ERR:
+        If objOleDbConnection IsNot Nothing Then objOleDbConnection.Close()
         If Err.Number = 5 Then
             MsgBox(Err.Description)
         Else

@@ -66,7 +66,7 @@ Partial Public Class StudentDemographic
         ' custom row with the next free number.
         If txtCustomInterventionNumber.Text <> "" And UCase(txtCustomInterventionIndicator.Text) = "C" Then
 
-            QueryCheckString = "Select InterventionNumber From Intervention where (custom='C') And (InterventionNumber=?)"
+            QueryCheckString = "Select InterventionNumber From Intervention where (custom='C') And (InterventionNumber=?) And (BehaviorID=?)"
 
             ' The same connection object is reopened after Close, so its connection string is set
             ' again before Open.
@@ -79,13 +79,14 @@ Partial Public Class StudentDemographic
             ' CShort throws on empty or non-numeric text and on values outside -32768 to 32767.
             ' The error goes to ErrorHandler and nothing is saved.
             selectMaxIntervention.Parameters.AddWithValue("@InterventionNumber", CShort(txtCustomInterventionNumber.Text))
+            selectMaxIntervention.Parameters.AddWithValue("@BehaviorID", currentBehaviorRow.Item(0))
 
             Dim CustomResults As OleDbDataReader
 
             CustomResults = selectMaxIntervention.ExecuteReader()
 
-            ' An existing number is updated in place, and an unknown one is inserted under the
-            ' number typed.
+            ' A number this behavior already has is updated in place, and an unknown one is inserted
+            ' under the number typed.
             If CustomResults.HasRows Then
                 CustomInterventionTableAdapter.UpdateCustomIntervention(txtCustomInterventionDescription.Text, currentBehaviorRow.Item(0), txtCustomInterventionNumber.Text)
             Else
@@ -117,6 +118,7 @@ Partial Public Class StudentDemographic
         Exit Sub
 
 ErrorHandler:
+        If NewConnection IsNot Nothing Then NewConnection.Close()
         If Err.Number = 5 Then
             MsgBox(Err.Number & " " & Err.Description)
         Else

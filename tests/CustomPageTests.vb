@@ -44,6 +44,11 @@ Public Class CustomPageTests
 
         Assert.Equal({"1|C|Yells", "2|C|Hides", "7||Behavior 7"}, StoredBehaviors())
         Assert.Empty(window.Messages)
+
+        form.txtCustomBehaviorNumber.Text = "one"
+        form.txtCustomBehaviorIndicator.Text = "C"
+        form.btnAddCustomBehavior.PerformClick()
+        Assert.Equal({"13 Conversion from string ""one"" to type 'Short' is not valid."}, window.Messages)
     End Sub
 
     <Fact>
@@ -103,6 +108,14 @@ Public Class CustomPageTests
         description.Text = "Changed"
         add.PerformClick()
         Assert.Equal({"1|C|Changed", "2|C|Second", "3||Standard"}, stored())
+
+        ' A number typed for this behavior that only another behavior has is added to this one.
+        adapter.Insert(Seed.Behavior(8), 5, "C", "Elsewhere")
+        window.Find(Of Windows.Forms.RichTextBox)("txtCustom" & kind & "Number").Text = "5"
+        window.Find(Of Windows.Forms.RichTextBox)("txtCustom" & kind & "Indicator").Text = "C"
+        description.Text = "Typed"
+        add.PerformClick()
+        Assert.Equal({"1|C|Changed", "2|C|Second", "3||Standard", "5|C|Elsewhere", "5|C|Typed"}, stored())
 
         items(form).Position = items(form).Find("Description", "Standard")
         edit.PerformClick()

@@ -35,9 +35,11 @@ Public Class PlanPagesTests
 
     <Fact>
     Public Sub TheBehaviorsPageGivesAndTakesAStudentsBehaviors()
+        Seed.Behavior(3)
+        Seed.Student("Baker")
         Dim form = window.Open()
         window.Show(form.pgeStudentBehaviors)
-        Assert.Equal(2, form.stdBehaviorDataGridView.Rows.Count)
+        Assert.Equal(3, form.stdBehaviorDataGridView.Rows.Count)
 
         window.Pick(form.stdBehaviorDataGridView, 1)
         form.btnAddStudentBehavior.PerformClick()
@@ -45,19 +47,32 @@ Public Class PlanPagesTests
         Assert.Equal({otherID}, From row In Links() Select row.BehaviorID)
         Assert.Equal("Behavior 2", form.StudentBehaviorDataGridView1.Rows(0).Cells(1).Value)
         Assert.True(form.StudentBehaviorDataGridView1.Rows(0).Selected)
-        Assert.Equal(1, form.stdBehaviorDataGridView.Rows.Count)
+        Assert.Equal(2, form.stdBehaviorDataGridView.Rows.Count)
 
+        ' An answer on the history panel waits in the dataset through two adds and a remove, to be saved at the close.
+        window.Show(form.pgeReports)
+        form.cmbReport.SelectedIndex = 2
+        window.Type(form.WhenRepeatedTextBox, "Grade 2")
+        window.Show(form.pgeStudentBehaviors)
         DoubleClick(form.stdBehaviorDataGridView)
-        Assert.Equal(2, Links().Count)
+        window.Pick(form.stdBehaviorDataGridView, 0)
+        form.btnAddStudentBehavior.PerformClick()
+        Assert.Equal(3, Links().Count)
         Assert.Equal(0, form.stdBehaviorDataGridView.Rows.Count)
 
-        window.Pick(form.StudentBehaviorDataGridView1, 0)
+        ' The first and the last row are selected, and the last one is current.
+        Dim kept = form.StudentBehaviorDataGridView1.Rows(1).Cells(1).Value
+        window.Pick(form.StudentBehaviorDataGridView1, 2, 0)
         form.btnRemoveStudentBehavior.PerformClick()
 
         Assert.StartsWith("Deleting a behavior will also delete", window.Messages.Single())
-        Assert.Equal(1, Links().Count)
-        Assert.Equal(1, form.StudentBehaviorDataGridView1.Rows.Count)
-        Assert.Equal(1, form.stdBehaviorDataGridView.Rows.Count)
+        Assert.Equal({kept}, From row In Seed.Stored(Of BIM_DataDataSet.StudentBehaviorDataTable)(AddressOf New StudentBehaviorTableAdapter().FillByBehaviorDetails) Select row("Description"))
+        Assert.Equal({kept}, From row As DataGridViewRow In form.StudentBehaviorDataGridView1.Rows Select row.Cells(1).Value)
+        Assert.True(form.StudentBehaviorDataGridView1.Visible)
+        Assert.Equal(2, form.stdBehaviorDataGridView.Rows.Count)
+        form.StudentBindingSource.MoveNext()
+        form.Close()
+        Assert.Equal("Grade 2", Seed.Stored(Of BIM_DataDataSet.StudentDataTable)(AddressOf New StudentTableAdapter().Fill).FindByStudentID(studentID).WhenRepeated)
     End Sub
 
     <Fact>
