@@ -127,7 +127,7 @@ Partial Public Class StudentDemographic
         End Try
     End Sub
 
-    Private Sub btnRemoveStudentBehavior_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveStudentBehavior.Click
+    Private Sub btnRemoveStudentBehavior_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemoveStudentBehavior.Click
         Dim curstudent As DataRowView = Me.StudentBindingSource.Current
         Try
             If MsgBox("Deleting a behavior will also delete all associated goals, objectives, and interventions.  Would you like to continue with the delete operation?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then

@@ -71,7 +71,7 @@ Partial Public Class StudentDemographic
         End Try
     End Sub
 
-    Private Sub btnGoToStudentBehavior_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGoToReports.Click
+    Private Sub btnGoToReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGoToReports.Click
         Try
             tabBIM.SelectedTab = pgeReports
         Catch ex As Exception
