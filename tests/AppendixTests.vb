@@ -2,7 +2,7 @@ Imports System.IO
 Imports System.Windows.Forms
 Imports DEMO
 
-''' <summary>Jobs 20 to 22: the appendix, the user's guide and About.</summary>
+''' <summary>The appendix, the user's guide and About.</summary>
 Public Class AppendixTests
     Implements IDisposable
 

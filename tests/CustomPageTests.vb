@@ -1,7 +1,7 @@
 Imports DEMO
 Imports DEMO.BIM_DataDataSetTableAdapters
 
-''' <summary>Jobs 12 to 15: the custom behaviors, goals, objectives and interventions.</summary>
+''' <summary>The custom behaviors, goals, objectives and interventions.</summary>
 Public Class CustomPageTests
     Implements IDisposable
 

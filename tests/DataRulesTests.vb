@@ -4,7 +4,7 @@ Imports DEMO.BIM_DataDataSetTableAdapters
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>The data rules the jobs rest on, through the adapters as the form calls them.</summary>
+''' <summary>The data rules the pages rest on, through the adapters as the form calls them.</summary>
 Public Class DataRulesTests
     Private ReadOnly data As New BIM_DataDataSet()
     Private ReadOnly students As New StudentTableAdapter()

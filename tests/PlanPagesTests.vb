@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports DEMO
 Imports DEMO.BIM_DataDataSetTableAdapters
 
-''' <summary>Jobs 7 to 11: a student's behaviors, goals, objectives and interventions.</summary>
+''' <summary>A student's behaviors, goals, objectives and interventions.</summary>
 Public Class PlanPagesTests
     Implements IDisposable
 

@@ -3,7 +3,7 @@ Imports System.Windows.Forms
 Imports DEMO
 Imports DEMO.BIM_DataDataSetTableAdapters
 
-''' <summary>Jobs 16 to 19: the reports page, its two panels and the report window.</summary>
+''' <summary>The reports page, its two panels and the report window.</summary>
 Public Class ReportsTests
     Implements IDisposable
 

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports DEMO
 Imports DEMO.BIM_DataDataSetTableAdapters
 
-''' <summary>Jobs 1 to 6 and 23: the students page, its navigator and search.</summary>
+''' <summary>The students page, its navigator and search.</summary>
 Public Class StudentPagesTests
     Implements IDisposable
 
