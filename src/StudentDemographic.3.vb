@@ -70,7 +70,7 @@ Partial Public Class StudentDemographic
             ' the search box setup, are skipped.
             If Me.BIM_DataDataSet.Student.Rows.Count = 0 Then
             Else
-                MessageBox.Show(ex.Message & Chr(10) & ex.StackTrace)
+                MessageBox.Show(ex.Message & vbLf & ex.StackTrace)
             End If
         End Try
     End Sub
@@ -163,7 +163,7 @@ Partial Public Class StudentDemographic
             Me.StudentInterventionTableAdapter.FillByInterventionDetails(Me.BIM_DataDataSet.StudentIntervention)
         Catch ex As Exception
             StudentBehaviorDataGridView1.Visible = True
-            MessageBox.Show(ex.Message & Chr(10) & ex.StackTrace)
+            MessageBox.Show(ex.Message & vbLf & ex.StackTrace)
         End Try
     End Sub
 
@@ -176,7 +176,7 @@ Partial Public Class StudentDemographic
             MsgBox("No Student Behavior has been selected.  You must select a Behavior before working with Goals.")
             Me.tabBIM.SelectedTab = Me.pgeStudentBehaviors
         Catch ex As Exception
-            MessageBox.Show(String.Concat(ex.Message, Chr(10), ex.StackTrace))
+            MessageBox.Show(String.Concat(ex.Message, vbLf, ex.StackTrace))
         End Try
     End Sub
 
@@ -189,7 +189,7 @@ Partial Public Class StudentDemographic
             MsgBox("No Student Behavior has been selected.  You must select a Behavior before working with Objectives.")
             Me.tabBIM.SelectedTab = Me.pgeStudentBehaviors
         Catch ex As Exception
-            MessageBox.Show(String.Concat(ex.Message, Chr(10), ex.StackTrace))
+            MessageBox.Show(String.Concat(ex.Message, vbLf, ex.StackTrace))
         End Try
     End Sub
 
@@ -202,7 +202,7 @@ Partial Public Class StudentDemographic
             MsgBox("No Student Behavior has been selected.  You must select a Behavior before working with Interventions.")
             Me.tabBIM.SelectedTab = Me.pgeStudentBehaviors
         Catch ex As Exception
-            MessageBox.Show(String.Concat(ex.Message, Chr(10), ex.StackTrace))
+            MessageBox.Show(String.Concat(ex.Message, vbLf, ex.StackTrace))
         End Try
     End Sub
 
