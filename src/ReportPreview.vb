@@ -19,17 +19,13 @@ Public Class ReportPreview
         Try
 
             Dim FolderPath As String
-            Dim rsts As New DataSet()
-            Dim da As New SqlClient.SqlDataAdapter()
 
             Dim rptDocument As New CrystalDecisions.CrystalReports.Engine.ReportDocument
-            Dim ci As New ConnectionInfo
 
             Me.Cursor = Cursors.WaitCursor
 
             FolderPath = UCase(System.Environment.GetFolderPath(Environment.SpecialFolder.CommonApplicationData) & "\" & Application.CompanyName & "\" & Application.ProductName)
 
-            Dim ti As New TableLogOnInfos
             Dim tiMDB As New TableLogOnInfo
 
             Dim ciMDB As New ConnectionInfo

@@ -303,14 +303,13 @@ Partial Public Class StudentDemographic
             ' NullReferenceException handler below asks for a selection.
             appName = appPath & "\PDF\" & lstAppendix.SelectedItem.ToString
             Dim appLoc As String
-            Dim ignore As Integer
             ' Searches every subfolder of this fixed folder and uses the first match. A missing
             ' folder raises DirectoryNotFoundException, which gives the same not-found message.
             If My.Computer.FileSystem.GetFiles("c:\program files\adobe\", FileIO.SearchOption.SearchAllSubDirectories, "AcroRd32.exe").Count > 0 Then
                 appLoc = My.Computer.FileSystem.GetFiles("c:\program files\adobe\", FileIO.SearchOption.SearchAllSubDirectories, "AcroRd32.exe")(0).ToString
                 ' The form path is wrapped in quotes so file names with spaces reach the reader as
                 ' one argument.
-                ignore = Shell(appLoc & " " & """" & appName & """")
+                Shell(appLoc & " " & """" & appName & """")
             Else
                 MsgBox("Acrobat Reader not found, please install.")
             End If

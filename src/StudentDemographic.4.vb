@@ -107,9 +107,7 @@ Partial Public Class StudentDemographic
         ' Current is Nothing when no student is selected. The first use of dvStudent.Item then
         ' throws NullReferenceException, which sends the user back to the Students page.
         Dim dvStudent As DataRowView = StudentBindingSource.Current
-        Dim dvStudentBehavior As DataRowView = StudentBehaviorBindingSource.Current
         Dim StudentID As Integer
-        Dim dvStudentIntervention As DataRowView = StudentBehaviorStudentInterventionBindingSource.Current
         Try
             If StudentBehaviorBindingSource.Count = 0 Then
                 dvStudent.BeginEdit()
@@ -158,8 +156,6 @@ Partial Public Class StudentDemographic
     End Sub
 
     Private Sub CustomBehaviorDataGridView_CellEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles CustomBehaviorDataGridView.CellEnter
-        Dim dvCustomBehavior As DataRowView = BehaviorBindingSource.Current
-
         On Error GoTo ErrHandler
 
         txtCustomBehaviorNumber.Text = ""
@@ -384,7 +380,6 @@ ErrHandler:
         Dim intStudentID As Integer
         Dim intStudentPosition As Integer
         Dim intBehaviorPosition As Integer
-        Dim dvStudentBehavior As DataRowView = StudentBehaviorBindingSource.Current
         Try
             Me.Cursor = Cursors.WaitCursor
 

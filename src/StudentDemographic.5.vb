@@ -3,8 +3,6 @@ Partial Public Class StudentDemographic
 
     Private Sub pgeStudents_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles pgeStudents.Leave
 
-        Dim currentStudent As DataRowView = Me.StudentBindingSource.Current
-
         Try
 
             If txtStudentID.Text <> "" Then
@@ -629,7 +627,6 @@ Partial Public Class StudentDemographic
     End Sub
 
     Private Sub Save_Behavior()
-        Dim currentStudentBehavior As DataRowView = Me.StudentBehaviorBindingSource.Current
         Dim currentPos As Integer
 
         Try
@@ -650,8 +647,6 @@ Partial Public Class StudentDemographic
         Dim currentInterventionPtr As Integer
 
         Try
-            Dim currentStudentBehaviorIntervention As DataRowView = Me.StudentBehaviorStudentInterventionBindingSource.Current
-
             currentInterventionPtr = StudentBehaviorStudentInterventionBindingSource.Position
             Me.StudentBehaviorStudentInterventionBindingSource.EndEdit()
             Me.StudentInterventionTableAdapter.Update(Me.BIM_DataDataSet.StudentIntervention)

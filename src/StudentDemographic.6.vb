@@ -13,7 +13,6 @@ Partial Public Class StudentDemographic
     ''' </summary>
     Private Sub txtInterventionDecision_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtInterventionDecision.Leave
         Try
-            Dim oRow As DataRowView = DirectCast(StudentBehaviorStudentInterventionBindingSource.Current, DataRowView)
             Dim pos As Integer = StudentBehaviorStudentInterventionBindingSource.Position
 
             ' EndEdit first commits the control's pending value into the row. Without it, Update
@@ -37,7 +36,6 @@ Partial Public Class StudentDemographic
     ''' </summary>
     Private Sub dtInterventionDate_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles dtInterventionDate.Leave
         Try
-            Dim oRow As DataRowView = DirectCast(StudentBehaviorStudentInterventionBindingSource.Current, DataRowView)
             Dim pos As Integer = StudentBehaviorStudentInterventionBindingSource.Position
 
             StudentBehaviorStudentInterventionBindingSource.EndEdit()
@@ -55,7 +53,6 @@ Partial Public Class StudentDemographic
     ''' </summary>
     Private Sub rbInterventionOutcomeNo_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbInterventionOutcomeNo.Leave
         Try
-            Dim oRow As DataRowView = DirectCast(StudentBehaviorStudentInterventionBindingSource.Current, DataRowView)
             Dim pos As Integer = StudentBehaviorStudentInterventionBindingSource.Position
             StudentBehaviorStudentInterventionBindingSource.EndEdit()
             StudentInterventionTableAdapter.Update(Me.BIM_DataDataSet.StudentIntervention)
@@ -72,7 +69,6 @@ Partial Public Class StudentDemographic
     ''' </summary>
     Private Sub rbInterventionOutcomeYes_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles rbInterventionOutcomeYes.Leave
         Try
-            Dim oRow As DataRowView = DirectCast(StudentBehaviorStudentInterventionBindingSource.Current, DataRowView)
             Dim pos As Integer = StudentBehaviorStudentInterventionBindingSource.Position
             StudentBehaviorStudentInterventionBindingSource.EndEdit()
             StudentInterventionTableAdapter.Update(Me.BIM_DataDataSet.StudentIntervention)
@@ -87,7 +83,6 @@ Partial Public Class StudentDemographic
     ''' Saves the current StudentBehavior row when focus leaves the field.
     ''' </summary>
     Private Sub TimeOfDayComboBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TimeOfDayComboBox.Leave
-        Dim oRow As DataRowView = DirectCast(StudentBehaviorBindingSource.Current, DataRowView)
         Try
             Dim pos As Integer = StudentBehaviorBindingSource.Position
             StudentBehaviorBindingSource.EndEdit()
@@ -107,7 +102,6 @@ Partial Public Class StudentDemographic
     ''' Same steps as TimeOfDayComboBox_Leave.
     ''' </summary>
     Private Sub DurationComboBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles DurationComboBox.Leave
-        Dim oRow As DataRowView = DirectCast(StudentBehaviorBindingSource.Current, DataRowView)
 
         Try
 
@@ -126,7 +120,6 @@ Partial Public Class StudentDemographic
     ''' Same steps as TimeOfDayComboBox_Leave.
     ''' </summary>
     Private Sub IntensityComboBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles IntensityComboBox.Leave
-        Dim oRow As DataRowView = DirectCast(StudentBehaviorBindingSource.Current, DataRowView)
 
         Try
 
@@ -147,7 +140,6 @@ Partial Public Class StudentDemographic
     ''' Same steps as TimeOfDayComboBox_Leave.
     ''' </summary>
     Private Sub FrequencyComboBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles FrequencyComboBox.Leave
-        Dim oRow As DataRowView = DirectCast(StudentBehaviorBindingSource.Current, DataRowView)
         Try
 
 
@@ -167,7 +159,6 @@ Partial Public Class StudentDemographic
     ''' Same steps as TimeOfDayComboBox_Leave.
     ''' </summary>
     Private Sub txtEducationalImpact_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEducationalImpact.Leave
-        Dim oRow As DataRowView = DirectCast(StudentBehaviorBindingSource.Current, DataRowView)
         Try
             Dim pos As Integer = StudentBehaviorBindingSource.Position
             StudentBehaviorBindingSource.EndEdit()
@@ -185,7 +176,6 @@ Partial Public Class StudentDemographic
     ''' Same steps as TimeOfDayComboBox_Leave.
     ''' </summary>
     Private Sub txtEvaluationResults_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtEvaluationResults.Leave
-        Dim oRow As DataRowView = DirectCast(StudentBehaviorBindingSource.Current, DataRowView)
         Try
             Dim pos As Integer = StudentBehaviorBindingSource.Position
             StudentBehaviorBindingSource.EndEdit()
@@ -204,7 +194,6 @@ Partial Public Class StudentDemographic
     ''' the single fields.
     ''' </summary>
     Private Sub tabFBAproperties_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tabFBAproperties.Leave
-        Dim oRow As DataRowView = DirectCast(StudentBehaviorBindingSource.Current, DataRowView)
         Try
             Dim pos As Integer = StudentBehaviorBindingSource.Position
             StudentBehaviorBindingSource.EndEdit()

@@ -243,7 +243,6 @@ ErrorHandler:
 
     Private Sub btnUsersGuide_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUsersGuide.Click
         Dim acrobat, path As String
-        Dim iTask As Integer
 
         Try
             path = appPath & "\Help\DEMO_Help.pdf"
@@ -255,7 +254,7 @@ ErrorHandler:
 
                 ' The guide path is quoted so that spaces in appPath are passed as one argument.
                 ' Wait is False, so the form stays responsive while the reader runs.
-                iTask = Shell(acrobat & " " & """" & path & """", AppWinStyle.NormalFocus, False)
+                Shell(acrobat & " " & """" & path & """", AppWinStyle.NormalFocus, False)
 
             Else
                 MsgBox("Acrobat Reader not found, please install.")
